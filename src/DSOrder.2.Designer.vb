@@ -237,6 +237,48 @@ Partial Public Class DSOrder
         Return type
     End Function
     
+    Public Delegate Sub OrderCustomerRowChangeEventHandler(ByVal sender As Object, ByVal e As OrderCustomerRowChangeEvent)
+    
+    Public Delegate Sub TagihRowChangeEventHandler(ByVal sender As Object, ByVal e As TagihRowChangeEvent)
+    
+    Public Delegate Sub KeuanganRowChangeEventHandler(ByVal sender As Object, ByVal e As KeuanganRowChangeEvent)
+    
+    Public Delegate Sub LapJualRowChangeEventHandler(ByVal sender As Object, ByVal e As LapJualRowChangeEvent)
+    
+    Public Delegate Sub LapHPPRowChangeEventHandler(ByVal sender As Object, ByVal e As LapHPPRowChangeEvent)
+    
+    Public Delegate Sub KartuPiutangRowChangeEventHandler(ByVal sender As Object, ByVal e As KartuPiutangRowChangeEvent)
+    
+    Public Delegate Sub LapBiayaRowChangeEventHandler(ByVal sender As Object, ByVal e As LapBiayaRowChangeEvent)
+    
+    Public Delegate Sub JurnalRowChangeEventHandler(ByVal sender As Object, ByVal e As JurnalRowChangeEvent)
+    
+    Public Delegate Sub KasRowChangeEventHandler(ByVal sender As Object, ByVal e As KasRowChangeEvent)
+    
+    Public Delegate Sub BankRowChangeEventHandler(ByVal sender As Object, ByVal e As BankRowChangeEvent)
+    
+    Public Delegate Sub PiutangRowChangeEventHandler(ByVal sender As Object, ByVal e As PiutangRowChangeEvent)
+    
+    Public Delegate Sub PersediaanRowChangeEventHandler(ByVal sender As Object, ByVal e As PersediaanRowChangeEvent)
+    
+    Public Delegate Sub HutangRowChangeEventHandler(ByVal sender As Object, ByVal e As HutangRowChangeEvent)
+    
+    Public Delegate Sub ModalRowChangeEventHandler(ByVal sender As Object, ByVal e As ModalRowChangeEvent)
+    
+    Public Delegate Sub PendapatanRowChangeEventHandler(ByVal sender As Object, ByVal e As PendapatanRowChangeEvent)
+    
+    Public Delegate Sub HPPRowChangeEventHandler(ByVal sender As Object, ByVal e As HPPRowChangeEvent)
+    
+    Public Delegate Sub LapLain2RowChangeEventHandler(ByVal sender As Object, ByVal e As LapLain2RowChangeEvent)
+    
+    Public Delegate Sub NeracaRowChangeEventHandler(ByVal sender As Object, ByVal e As NeracaRowChangeEvent)
+    
+    Public Delegate Sub KewajibanRowChangeEventHandler(ByVal sender As Object, ByVal e As KewajibanRowChangeEvent)
+    
+    Public Delegate Sub NModalRowChangeEventHandler(ByVal sender As Object, ByVal e As NModalRowChangeEvent)
+    
+    Public Delegate Sub tandaterimaRowChangeEventHandler(ByVal sender As Object, ByVal e As tandaterimaRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -23,7 +23,7 @@ Public Class MDI
     End Sub
 
     Private Sub BukuBesarTol_Click(sender As Object, e As EventArgs) Handles BukuBesarTol.Click
-        With BukuJurnalFrm
+        With JurnalFrm
             .MdiParent = Me
             .Show()
             .Focus()
@@ -97,7 +97,7 @@ Public Class MDI
 
     Private Sub KasKeluarTools_Click(sender As Object, e As EventArgs) Handles KasKeluarTools.Click
 
-        With KasKeluar
+        With JurnalManualFrm
             .MdiParent = Me
             .Show()
             .Focus()

@@ -22,13 +22,13 @@ Namespace My
                           outputTemplate:="{Timestamp:yyyy-MM-dd HH:mm:ss.fff zzz} [{Level:u3}] {Message:lj}{NewLine}{Exception}") _
                     .CreateLogger()
 
-            Log.Logger = logger
+            Serilog.Log.Logger = logger
         End Sub
 
         ' Mengatur flush pada keluaran Serilog ketika aplikasi berhenti
         Private Shared Sub OnProcessExit(sender As Object, e As EventArgs)
             ' Flushes buffered log events before the process ends.
-            Log.CloseAndFlush()
+            Serilog.Log.CloseAndFlush()
         End Sub
 
         Public Sub Main()
@@ -67,16 +67,16 @@ Namespace My
                     KodeTransaksi = "SS"
                     Database = "obdarel_cv"
             End Select
-            Log.Information("Application started for database {Database} with application {Application}", Database, NamaAplikasi)
+            Serilog.Log.Information("Application started for database {Database} with application {Application}", Database, NamaAplikasi)
 
         End Sub
         Private Shared Sub OnUnhandledException(sender As Object, args As UnhandledExceptionEventArgs)
             ' ExceptionObject need not be an Exception, so the raw object is logged instead.
             Dim ex = TryCast(args.ExceptionObject, Exception)
             If ex IsNot Nothing Then
-                Log.Fatal(ex, "Unhandled exception occurred")
+                Serilog.Log.Fatal(ex, "Unhandled exception occurred")
             Else
-                Log.Fatal("Unhandled exception occurred: {ExceptionObject}", args.ExceptionObject)
+                Serilog.Log.Fatal("Unhandled exception occurred: {ExceptionObject}", args.ExceptionObject)
             End If
         End Sub
     End Class

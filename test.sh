@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds the program and its tests and runs the tests (needs a display: xvfb-run -a bash test.sh).
+set -e
+cd "$(dirname "$0")"
+bash db/start-db.sh "${EVNOVEL_TEST_DB:-evnovel_test}"
+dotnet build tests/Evnovel.Tests.vbproj -v q
+# The runner sits beside the program's files, so that the program's start-up folder holds
+# server.txt, Report\ and ReportTemp\ as it does when the program runs.
+out=tests/bin/Debug/net48
+cp "$(dirname "$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)")"/* "$out"/
+MONO_IOMAP=all mono "$out/xunit.console.exe" "$out/Evnovel.Tests.dll" -noshadow -parallel none -noappdomain
