@@ -3,7 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 bash db/start-db.sh "${EVNOVEL_TEST_DB:-evnovel_test}"
-dotnet build tests/Evnovel.Tests.vbproj -v q
+dotnet build tests/Evnovel.Tests.vbproj -v q -nologo -clp:ErrorsOnly
 # The runner sits beside the program's files, so that the program's start-up folder holds
 # server.txt, Report\ and ReportTemp\ as it does when the program runs.
 out=tests/bin/Debug/net48
