@@ -726,7 +726,7 @@ Public Class imporOrder
         tb_Order_sup_dtl = dtl
         Return noOrdersup
     End Function
-    Private Function GOrderSup(ByVal cn As MySqlConnection, ByVal tr As MySqlTransaction, tglOrder As Date) As String
+    Public Function GOrderSup(ByVal cn As MySqlConnection, ByVal tr As MySqlTransaction, tglOrder As Date) As String
         Dim sqlX As String
         Dim noMaxSup As String
         Dim noLastSup, Nomaxs As String

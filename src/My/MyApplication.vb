@@ -5,8 +5,8 @@ Namespace My
 
     Partial Friend Class MyApplication
         Public Property NamaAplikasi As String
-        Public Property KodeTransaksi As String
-        Public Property Database As String
+        Public Shared Property KodeTransaksi As String
+        Public Shared Property Database As String
 
         ' Inisialisasi Serilog saat aplikasi dimulai
         Private Shared Sub InitializeLogger()
