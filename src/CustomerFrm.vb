@@ -10,10 +10,11 @@ Public Class CustomerFrm
 
     Private Sub CustomerFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DCustomer = New CustomerClass
-        ' The grid is bound once to DCustomer's table. Tampil never touches the grid itself.
-        DGCustomer.DataSource = DCustomer.tbCustomer
         kodeCustomer.Text = "(Otomatis)"
         Tampil()
+        ' The grid is bound once to DCustomer's table. Tampil never touches the grid itself.
+        ' Bound after the first fill: Mono's grid does not pick up columns added to a bound table.
+        DGCustomer.DataSource = DCustomer.tbCustomer
     End Sub
     '=================================================================================================
 
