@@ -91,7 +91,7 @@ Public Class CariOrder
                 .OrderSup.Text = OrderSup(dtx(0)("no_order"))
             End With
             ' Runs last, so the window closes only after every invoice field is set.
-            Me.Dispose()
+            Me.Close()
         End Using
     End Sub
 

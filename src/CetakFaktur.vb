@@ -1,8 +1,19 @@
-' Placeholder: its job comes with a later issue.
+''' <summary>Lists faktur_jual and shows the chosen invoice through TampilOrder.</summary>
 Public Class CetakFaktur
-    Inherits Form
+    Private Sub CetakFaktur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DGFaktur.DataSource = DataFakturFrm.DaftarFaktur(CariTxt.Text)
+    End Sub
 
-    Public Sub New()
-        Text = "Cetak Faktur"
+    Private Sub TampilBtn_Click(sender As Object, e As EventArgs) Handles TampilBtn.Click
+        DGFaktur.DataSource = DataFakturFrm.DaftarFaktur(CariTxt.Text)
+    End Sub
+
+    Private Sub CetakBtn_Click(sender As Object, e As EventArgs) Handles CetakBtn.Click, DGFaktur.DoubleClick
+        If DGFaktur.CurrentRow Is Nothing Then Exit Sub
+        With New TampilOrder
+            .Text = "Nota Faktur"
+            .FilterNoOrder = DGFaktur.CurrentRow.Cells(0).Value
+            .ShowDialog()
+        End With
     End Sub
 End Class

@@ -214,7 +214,7 @@ Public Class EditFaktur
                     QInsert.Parameters("@no_order").Value = NoOrderEdit.Text
                     QInsert.Parameters("@no_ordersup").Value = noOrderSup
                     QInsert.Parameters("@kodebrg").Value = KodeBrg
-                    QInsert.Parameters("@namabrg").Value = DGOrder.Item("Cnamabrg", i).Value.ToString
+                    QInsert.Parameters("@namabrg").Value = DGOrder.Item("CNamaBrg", i).Value.ToString
                     QInsert.Parameters("@qtyorder").Value = Qty
                     QInsert.Parameters("@qtyterima").Value = QtyTerima
                     QInsert.Parameters("@qtysisa").Value = QSisa
@@ -226,7 +226,7 @@ Public Class EditFaktur
                     QInsert.Parameters("@diskonrp").Value = DGOrder.Item("CHargaSup", i).Value
                     QInsert.Parameters("@subtotal").Value = Convert.ToDecimal(DGOrder.Item("CJumlahCustomer", i).Value)
                     QInsert.Parameters("@satuan").Value = DGOrder.Item("CSatuan", i).Value.ToString
-                    QInsert.Parameters("@isiperdos").Value = Convert.ToDecimal(DGOrder.Item("CIsiperdos", i).Value)
+                    QInsert.Parameters("@isiperdos").Value = Convert.ToDecimal(DGOrder.Item("CIsiPerdos", i).Value)
                     QInsert.Parameters("@dno_order").Value = DGOrder.Item("dno_order", i).Value.ToString
                     QInsert.ExecuteNonQuery()
 
@@ -363,7 +363,6 @@ Public Class EditFaktur
         ' noreferensi and no_akun already exists; if no such row exists, nothing changes and no
         ' error is raised.
         Dim CMD As New MySqlCommand(GQuery, DCon.MySqlKoneksi, transaction)
-        CMD.Prepare()
 
 
         ' All nine parameters are created once with placeholder values. Each journal line below
@@ -574,12 +573,15 @@ Public Class EditFaktur
             ' CQtyTerima or CQtySisa. Edits to any other column leave the row as it is.
             If Not (col <> "CDiskonCus" AndAlso e.ColumnIndex <> CInputQty.Index AndAlso e.ColumnIndex <> CQtyOrder.Index AndAlso
                e.ColumnIndex <> CQtyTerima.Index) OrElse e.ColumnIndex = CQtySisa.Index Then
+                ' The cell writes below raise this handler again; IsLoading keeps them from
+                ' recalculating in turn (reset after the Try).
+                IsLoading = True
 
                 Dim InputQty = Convert.ToDouble(DGOrder.Item("CInputQty", e.RowIndex).Value)
                 Dim HrgBrgCus = Convert.ToDecimal(DGOrder.Item("CHargaBrg", e.RowIndex).Value)
                 Dim IsiPerdos As Double
                 Dim QtyTerima = Convert.ToDouble(DGOrder.Item("CQtyTerima", e.RowIndex).Value)
-                IsiPerdos = Convert.ToDouble(DGOrder.Item("CIsiperdos", e.RowIndex).Value)
+                IsiPerdos = Convert.ToDouble(DGOrder.Item("CIsiPerdos", e.RowIndex).Value)
 
                 ' Qty sisa is recalculated only for quantity edits; a discount edit only reprices
                 ' the line.
@@ -588,20 +590,20 @@ Public Class EditFaktur
                     If QtyTerima = 0 Then
                         ' With nothing received yet and an order of 10, an input of 4 gives sisa
                         ' 6.
-                        DGOrder.Item("Cqtysisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - InputQty
+                        DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - InputQty
                     Else
                         ' With CQtyTerima 4, order 10 and sisa 6: input 7 gives 6 − 3 = 3, input 2
                         ' gives 6 + 2 = 8, input 4 gives 10 − 4 = 6, and input 0 gives 10 and
                         ' resets CQtyTerima to 0. The first two cases adjust the current sisa
                         ' instead of recomputing it from the order.
                         If InputQty > QtyTerima Then
-                            DGOrder.Item("Cqtysisa", e.RowIndex).Value = DGOrder.Item("Cqtysisa", e.RowIndex).Value - (InputQty - QtyTerima)
+                            DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtySisa", e.RowIndex).Value - (InputQty - QtyTerima)
                         ElseIf InputQty > 0 And InputQty < QtyTerima Then
-                            DGOrder.Item("Cqtysisa", e.RowIndex).Value = DGOrder.Item("Cqtysisa", e.RowIndex).Value + (QtyTerima - InputQty)
+                            DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtySisa", e.RowIndex).Value + (QtyTerima - InputQty)
                         ElseIf InputQty = QtyTerima Then
-                            DGOrder.Item("Cqtysisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - DGOrder.Item("Cqtyterima", e.RowIndex).Value
+                            DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - DGOrder.Item("CQtyTerima", e.RowIndex).Value
                         ElseIf InputQty = 0 Then
-                            DGOrder.Item("Cqtysisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - InputQty
+                            DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - InputQty
                             DGOrder.Item("CQtyTerima", e.RowIndex).Value = 0
                         End If
                     End If
@@ -626,6 +628,7 @@ Public Class EditFaktur
         Catch ex As Exception
 
         End Try
+        IsLoading = False
     End Sub
     ''' <summary>
     ''' Updates the existing history_terima row for the invoice; no row is inserted. The bank fields

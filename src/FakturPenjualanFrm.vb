@@ -186,7 +186,7 @@ Public Class FakturPenjualanFrm
 					' Each row carries its own order number and overwrites NoOrder.Text, so after
 					' the loop the field holds the last row's order. The header above was inserted
 					' with the value the field had before the loop.
-					Me.NoOrder.Text = DGOrder("CNo_order", I).Value
+					Me.NoOrder.Text = DGOrder("CNo_Order", I).Value
 					'Update ke order customer diskon_customer
 					Dim CmdTextx = "Update order_customer_dtl set diskon_customer=@diskon_customer 
                                 where no_order=@no_order and kodebrg=@kodebrg"
@@ -198,11 +198,10 @@ Public Class FakturPenjualanFrm
 					' that. no_ordersup is set only here, so every row updates the same supplier
 					' order.
 					If XZ = 0 Then
-						.Prepare()
 						.Parameters.AddWithValue("no_faktur", NoFaktur.Text)
 						.Parameters.AddWithValue("no_order", NoOrder.Text)
 						.Parameters.AddWithValue("kodebrg", DGOrder(0, I).Value)
-						.Parameters.AddWithValue("namabrg", DGOrder("Cnamabrg", I).Value)
+						.Parameters.AddWithValue("namabrg", DGOrder("CNamaBrg", I).Value)
 						.Parameters.AddWithValue("qtyorder", DGOrder("CQtyOrder", I).Value)
 						.Parameters.AddWithValue("qtyterima", Double.Parse(DGOrder("CInputQty", I).Value.ToString))
 						.Parameters.AddWithValue("harga", DGOrder("CHargaBrg", I).Value)
@@ -210,7 +209,7 @@ Public Class FakturPenjualanFrm
 						.Parameters.AddWithValue("harga_stdiskon", DGOrder("CHargaDiskon", I).Value)
 						.Parameters.AddWithValue("diskonrp", DGOrder("CHargaSup", I).Value)
 						.Parameters.AddWithValue("satuan", DGOrder("CSatuan", I).Value)
-						.Parameters.AddWithValue("isiperdos", DGOrder("CIsiperdos", I).Value)
+						.Parameters.AddWithValue("isiperdos", DGOrder("CIsiPerdos", I).Value)
 						.Parameters.AddWithValue("subtotal", DGOrder("CJumlahCustomer", I).Value)
 						.Parameters.AddWithValue("subtotalsup", DGOrder("CJumlahHargaSup", I).Value)
 						.Parameters.AddWithValue("dno_order", NoOrder.Text)
@@ -220,7 +219,7 @@ Public Class FakturPenjualanFrm
 						.Parameters("no_faktur").Value = NoFaktur.Text
 						.Parameters("no_order").Value = NoOrder.Text
 						.Parameters("kodebrg").Value = DGOrder(0, I).Value
-						.Parameters("namabrg").Value = DGOrder("Cnamabrg", I).Value
+						.Parameters("namabrg").Value = DGOrder("CNamaBrg", I).Value
 						.Parameters("qtyorder").Value = DGOrder("CQtyOrder", I).Value
 						.Parameters("qtyterima").Value = Double.Parse(DGOrder("CInputQty", I).Value.ToString)
 						.Parameters("harga").Value = DGOrder("CHargaBrg", I).Value
@@ -525,8 +524,8 @@ Public Class FakturPenjualanFrm
 			' recompute.
 			If e.ColumnIndex = 3 Or e.ColumnIndex = 14 Then
 				Dim qty As Double = CDbl(DGOrder(8, e.RowIndex).Value)
-				Dim Harga As Decimal = DGOrder.Item("Chargabrg", e.RowIndex).Value
-				Dim Isiperdos As Double = CDbl(DGOrder.Item("CIsiperdos", e.RowIndex).Value)
+				Dim Harga As Decimal = DGOrder.Item("CHargaBrg", e.RowIndex).Value
+				Dim Isiperdos As Double = CDbl(DGOrder.Item("CIsiPerdos", e.RowIndex).Value)
 				' The gross amount is quantity times price times units per box, e.g. 2 × 5,000 ×
 				' 12 = 120,000. The customer and supplier amounts are both derived from this same
 				' gross through their own discount columns.
@@ -543,11 +542,11 @@ Public Class FakturPenjualanFrm
 		Try
 			If e.ColumnIndex = 8 Then
 				Dim qty As Double = CDbl(DGOrder(e.ColumnIndex, e.RowIndex).Value)
-				Dim Harga As Decimal = DGOrder.Item("Chargabrg", e.RowIndex).Value
-				Dim Isiperdos As Double = CDbl(DGOrder.Item("CIsiperdos", e.RowIndex).Value)
+				Dim Harga As Decimal = DGOrder.Item("CHargaBrg", e.RowIndex).Value
+				Dim Isiperdos As Double = CDbl(DGOrder.Item("CIsiPerdos", e.RowIndex).Value)
 				' When the input exceeds the remaining quantity, the cell keeps the typed value,
 				' but the row amounts and totals stay as they were.
-				If Not (qty > DGOrder.Item("CqtySisa", e.RowIndex).Value) Then
+				If Not (qty > DGOrder.Item("CQtySisa", e.RowIndex).Value) Then
 					Dim Subtotal As Decimal = qty * Harga * Isiperdos
 					DGOrder.Item("CJumlahCustomer", e.RowIndex).Value = HitungDiskonFl(DGOrder.Item("CDiskonCus", e.RowIndex).Value, Subtotal)
 					DGOrder.Item("CJumlahHargaSup", e.RowIndex).Value = HitungDiskonFl(DGOrder.Item("CHargaSup", e.RowIndex).Value, Subtotal)
