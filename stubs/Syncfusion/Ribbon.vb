@@ -36,18 +36,23 @@ Namespace Syncfusion.Windows.Forms.Tools
         Public Property Position As Integer
     End Class
 
-    ''' <summary>The body of a ribbon tab: lays its strips out left to right (each at least as
-    ''' wide as its items need) and writes each strip's Text under it.</summary>
+    ''' <summary>The body of a ribbon tab: lays its strips out left to right, each as wide as
+    ''' its items and its caption need, writes each strip's Text under it, and scrolls sideways
+    ''' when the strips are wider than the ribbon.</summary>
     Public Class RibbonPanel
         Inherits Panel
         Public Property ScrollPosition As Integer
+        Public Sub New()
+            AutoScroll = True
+        End Sub
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            Dim x = 2
+            Dim x = 2 + AutoScrollPosition.X
             For Each c As Control In Controls
-                Dim w = Math.Max(c.Width, c.GetPreferredSize(New Size(0, 0)).Width)
+                Dim w = Math.Max(c.GetPreferredSize(New Size(0, 0)).Width, TextRenderer.MeasureText(c.Text, Font).Width + 8)
                 c.SetBounds(x, 1, w, c.Height)
+                c.PerformLayout()
                 x += w + 5
             Next
             Invalidate()
