@@ -264,6 +264,8 @@ CREATE TABLE faktur_jual_dtl (
 
 -- Receivables per invoice (customer side); history_bayar below has the same columns and holds
 -- payables per delivery note, with the supplier id and name in idcustomer and namatoko.
+-- lunas is a plain TINYINT: HistoryBayarFrm reads it back and compares it with 1, and the
+-- connector would read a TINYINT(1) as a Boolean (True is not 1 in VB).
 CREATE TABLE history_terima (
   id            INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
   idxhistory    VARCHAR(20)   DEFAULT '0',
@@ -271,7 +273,7 @@ CREATE TABLE history_terima (
   tanggalinput  DATE          NULL,
   terimatagihan DECIMAL(18,2) DEFAULT 0,
   selisih       DECIMAL(18,2) DEFAULT 0,
-  lunas         TINYINT(1)    DEFAULT 0,
+  lunas         TINYINT       DEFAULT 0,
   idcustomer    VARCHAR(8)    DEFAULT '',
   namatoko      VARCHAR(100)  DEFAULT '',
   nojurnal      INT           DEFAULT 0,

@@ -634,7 +634,7 @@ Public Class FakturPenjualanFrm
 		Cmd2.Dispose()
 	End Sub
 
-	Private Function AutoTerima() As String
+	Friend Function AutoTerima() As String
 
 		Dim TL As String = "TP"
 		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX, TmpUrutanX As String
@@ -661,7 +661,7 @@ Public Class FakturPenjualanFrm
 		Return OutPutKode
 
 	End Function
-	Private Function AutoTerimaPL() As String
+	Friend Function AutoTerimaPL() As String
 
 		Dim TL As String = "PL"
 		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX, TmpUrutanX As String

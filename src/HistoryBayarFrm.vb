@@ -25,7 +25,7 @@ Public Class HistoryBayarFrm
         Dim Query As String
         ' A paid row's amount is shown as terimatagihan + selisih (1000 with selisih -50 shows
         ' 950). Other rows show terimatagihan unchanged.
-        Query = "select a.nofaktur,a.tanggalinput,
+        Query = "select a.nofaktur,a.tanggalinput,a.tanggalfaktur,
             if(a.lunas=1,a.terimatagihan-(a.selisih*-1),terimatagihan) as terimatagihan,selisih,
             Idcustomer,namatoko,idxhistory,nojurnal,lunas,akunbank,bank,totalorder,jatuhtempo From history_bayar a   
             where idxhistory =@idx"
@@ -64,7 +64,7 @@ Public Class HistoryBayarFrm
                     ' keeps a placeholder row from shifting RowCount.
                     DGTagih.Item("CNo", Baris).Value = DTTagih(Baris).Item("idxhistory")
                     DGTagih.Item("CNoSJ", Baris).Value = DTTagih(Baris).Item("nofaktur")
-                    DGTagih.Item("CTanggal", Baris).Value = DTTagih(Baris).Item("tanggalinput")
+                    DGTagih.Item("CTanggal", Baris).Value = DTTagih(Baris).Item("tanggalfaktur")
                     DGTagih.Item("CNilaiBeli", Baris).Value = DTTagih(Baris).Item("totalorder")
                     DGTagih.Item("CBayarTagihan", Baris).Value = DTTagih(Baris).Item("terimatagihan")
                     If DTTagih(Baris).Item("lunas") = 1 Then
@@ -78,10 +78,10 @@ Public Class HistoryBayarFrm
                     DGTagih.Item("CPerubahan", Baris).Value = 0
                     DGTagih.Item("CSelisih", Baris).Value = 0
 
-                    DGTagih.Item("Cnojurnal", Baris).Value = DTTagih(Baris).Item("nojurnal")
+                    DGTagih.Item("CNoJurnal", Baris).Value = DTTagih(Baris).Item("nojurnal")
                     DGTagih.Item("CIdCustomer", Baris).Value = DTTagih(Baris).Item("namatoko")
                     DGTagih.Item("CIdCustomerBenar", Baris).Value = DTTagih(Baris).Item("idCustomer")
-                    DGTagih.Item("Cjatuhtempo", Baris).Value = DTTagih(Baris).Item("jatuhtempo")
+                    DGTagih.Item("CJatuhTempo", Baris).Value = DTTagih(Baris).Item("jatuhtempo")
                 End With
             Next
             HitungTotal()
@@ -296,7 +296,7 @@ Public Class HistoryBayarFrm
                 Keterangan = String.Format("Pelunasan Pembelian No SuratJalan {0}", noSuratjalan)
                 Dim querylawan As String = "Insert Into ak_bukujurnal set no=@no,tanggal=@tanggal,noreferensi=@no_faktur,keterangan=@keterangan,
                                     no_akun='2-10-001',debit=@jumlah,kredit=0,periode=@periode,cors=@cors;
-                                    Update faktur_jual set transfer=(transfer+@bayarbaru)-@bayarlama,lunas_beli=@lunas where no_faktur=@no_faktur"
+                                    Update faktur_jual set transfer=(transfer+@bayarbaru)-@bayarlama,lunas_beli=@lunas where no_suratjalan=@no_faktur"
                 Dim cmdlawan3 As New MySql.Data.MySqlClient.MySqlCommand(querylawan, DCon.MySqlKoneksi)
                 cmdlawan3.Parameters.AddWithValue("tanggal", Tanggal)
                 cmdlawan3.Parameters.AddWithValue("no_faktur", noSuratjalan)
@@ -312,7 +312,7 @@ Public Class HistoryBayarFrm
                 cmdlawan3.Dispose()
 
                 '------------------Hapus DetailBayar------------------------------------------------------------------------------------------------------->>
-                Dim namatoko As String = DGTagih.Item("CIdcustomer", x).Value
+                Dim namatoko As String = DGTagih.Item("CIdCustomer", x).Value
                 ' The old history row for this delivery note is deleted before SimpanHutang
                 ' inserts its replacement. Reversing these two steps would leave two rows for the
                 ' same note and reference.
@@ -390,7 +390,7 @@ Public Class HistoryBayarFrm
                 ' reduce to that same difference. For a paid row stored as 1000 with selisih -50,
                 ' the grid shows 950, so 950 - (-50) = 1000 is recovered, and entering 1000 gives
                 ' CSelisih 0.
-                DGTagih.Item("Cselisih", e.RowIndex).Value = DGTagih.Item("CPerubahan", e.RowIndex).Value - selisih
+                DGTagih.Item("CSelisih", e.RowIndex).Value = DGTagih.Item("CPerubahan", e.RowIndex).Value - selisih
                 HitungTotal()
             End If
             If e.ColumnIndex = 8 Then
@@ -444,7 +444,7 @@ Public Class HistoryBayarFrm
         Dim BayarTagihan As Decimal = 0
         Dim sel As Decimal = 0
         noref = NorefPelunasanTxt.Text
-        Dim NoJurnalImport As String = DGTagih.Item("Cnojurnal", 0).Value
+        Dim NoJurnalImport As String = DGTagih.Item("CNoJurnal", 0).Value
         Dim idcustomer As String = ""
         Dim namacustomer As String = ""
 

@@ -124,7 +124,7 @@ Public Class NorefPelunasan
             Return
         End Try
         frm = Nothing
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub InsertDataBtn_Click(sender As Object, e As EventArgs) Handles InsertDataBtn.Click
         InsertData()

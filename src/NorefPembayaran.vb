@@ -128,7 +128,7 @@ Public Class NorefPembayaran
             Exit Sub
         End Try
         FrmAgen = Nothing
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub InsertDataBtn_Click(sender As Object, e As EventArgs) Handles InsertDataBtn.Click
         InsertData()
