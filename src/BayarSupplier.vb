@@ -1,8 +1,11 @@
-' Placeholder: its job comes with a later issue.
+''' <summary>
+''' Records a payment to a supplier for its delivery notes under a PL number
+''' (FakturPenjualanFrm.AutoTerimaPL): TerimaDariCustomer on the supplier side, in the shape
+''' HistoryBayarFrm changes and deletes.
+''' </summary>
 Public Class BayarSupplier
-    Inherits Form
-
     Public Sub New()
-        Text = "Pelunasan Supplier"
+        InitializeComponent()
+        Supplier = True
     End Sub
 End Class
