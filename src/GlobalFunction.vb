@@ -10,12 +10,17 @@ Public Module GlobalFunction
     Public Password As String = "evnovel"
     Public Port As String = "3307"
 
+    ' My.Application is one object per thread, so the last value seen is also kept here for work
+    ' run on another thread (ImporPL.ImporData under Task.Run).
+    Private _database As String
     Public Property Database As String
         Get
-            Return My.Application.Database
+            If My.Application.Database IsNot Nothing Then _database = My.Application.Database
+            Return _database
         End Get
         Set(value As String)
             My.Application.Database = value
+            _database = value
         End Set
     End Property
 

@@ -158,9 +158,8 @@ Public Class ImporPL
         If OpenFileDialog1.FileName = "" Then
         Else
             filPilih = OpenFileDialog1.FileName
-            ' Only the file name is kept, and every import opens TextBoxExt1.Text, so the file is
-            ' found relative to the process's current directory.
-            TextBoxExt1.Text = System.IO.Path.GetFileName(filPilih)
+            ' Every import opens TextBoxExt1.Text, so it keeps the full path.
+            TextBoxExt1.Text = filPilih
             Try
                 If MessageBox.Show(String.Format("Impor {0} Sekarang?", Me.Text), "Konfirmasi", MessageBoxButtons.YesNo,
         MessageBoxIcon.Exclamation) = vbYes Then

@@ -16,16 +16,17 @@ Public Class SupplierFrm
     End Sub
 
     ''' <summary>
-    ''' The grids are bound to the class tables before Tampil fills them. "(Otomatis)" marks the
-    ''' form as holding a new, unsaved supplier.
+    ''' The grids are bound to the class tables after Tampil first fills them, so they take the
+    ''' tables' columns (Mono's grid adds no columns that appear after binding). "(Otomatis)" marks
+    ''' the form as holding a new, unsaved supplier.
     ''' </summary>
     Private Sub SupplierFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DSup = New SupplierClass
-        DGSupplier.DataSource = DSup.tbSupplier
         dBarang = New BarangClass
-        DGBarang.DataSource = dBarang.BrgDataTable
         idSupplier.Text = "(Otomatis)"
         Call Tampil()
+        DGSupplier.DataSource = DSup.tbSupplier
+        DGBarang.DataSource = dBarang.BrgDataTable
         Call SetAkun()
     End Sub
 
@@ -108,13 +109,13 @@ Public Class SupplierFrm
         ' revenue, HPP and inventory rows.
         Dim Cmd As MySqlCommand = New MySqlCommand(Str, dBarang.MySqlKoneksi)
         With Cmd.Parameters
-            Cmd.Prepare()
             .AddWithValue("no_akun", noPendapatan.Text)
             .AddWithValue("akun", NamaAkun.Text)
             .AddWithValue("kategori", "PENDAPATAN")
             .AddWithValue("laporan", "LABARUGI")
             .AddWithValue("jenisakun", "K")
         End With
+        Cmd.Prepare()
         Cmd.ExecuteNonQuery()
 
         With Cmd
@@ -277,7 +278,7 @@ Public Class SupplierFrm
         Me.Close()
     End Sub
 
-    Private Sub FilterTxt_TextChanged(sender As Object, e As EventArgs)
+    Private Sub FilterTxt_TextChanged(sender As Object, e As EventArgs) Handles FilterTxt.TextChanged
         ' Stopping before starting restarts the 750 ms countdown, so the list refreshes once
         ' typing pauses.
         Timer1.Stop()
