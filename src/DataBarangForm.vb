@@ -113,10 +113,10 @@ Public Class DataBarangForm
             MessageBox.Show("Pilih Barang Terlebih Dahulu", "Pilih Barang", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        With FormInsertDiskonCustomer
-            .KodeBrg = KodeLama
-            .ShowDialog()
-        End With
+        ' Shown modeless: the form closes itself with Dispose, which under Mono leaves a modal
+        ' loop running and every other window disabled.
+        Dim frm As New FormInsertDiskonCustomer With {.KodeBrg = KodeLama}
+        frm.Show()
     End Sub
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click

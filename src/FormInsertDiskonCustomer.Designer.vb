@@ -31,6 +31,7 @@ Partial Class FormInsertDiskonCustomer
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 39)
         Me.DataGridView1.Name = "DataGridView1"

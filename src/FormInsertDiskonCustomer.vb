@@ -97,8 +97,6 @@ ORDER BY customer.idcustomer;"
             For Each r As DataGridViewRow In DataGridView1.Rows
                 ' Pastikan baris yang akan diproses bukan baris baru (AllowUserToAddRows = False)
                 If r.IsNewRow Then
-                    ' This grid keeps the default AllowUserToAddRows, so the last row is the empty
-                    ' new-row placeholder.
                     Continue For
                 End If
 

@@ -161,18 +161,16 @@ Public Class SupplierBarangTests
         Try
             f.Show()
             Raise(f.DGBarang, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
-            Dim rows = 0
-            Using d As New Dialogs With {.OnDialog = Sub(dlg)
-                                                         Dim di = TryCast(dlg, FormInsertDiskonCustomer)
-                                                         If di Is Nothing Then dlg.Close() : Return
-                                                         rows = di.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
-                                                         di.DataGridView1("diskon", 1).Value = "7.5"
-                                                         di.BeginInvoke(Sub() di.Button1.PerformClick())
-                                                     End Sub}
-                f.DiskonBtn.PerformClick()
-                Assert.Equal({"Diskon Customer Barang BR2", "Info"}, d.Seen)
+            f.DiskonBtn.PerformClick()
+            Dim di = Application.OpenForms.OfType(Of FormInsertDiskonCustomer).Single()
+            Assert.Equal("Diskon Customer Barang BR2", di.Text)
+            Assert.Equal(2, di.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            di.DataGridView1("diskon", 1).Value = "7.5"
+            Using d As New Dialogs With {.Answer = "OK"}
+                di.Button1.PerformClick()
+                Assert.Equal({"Info"}, d.Seen)
             End Using
-            Assert.Equal(2, rows)
+            Assert.True(di.IsDisposed)
             Assert.Equal("CS000001:|CS000002:7.5", TestDb.Scalar("select group_concat(idcustomer,':',diskon order by idcustomer separator '|') from customer_diskon where kodebrg='BR2'"))
         Finally
             f.Dispose()
