@@ -83,6 +83,7 @@ Public Module globalMod
     Public Function NoJurnal() As Integer
         Try
             Using con As New MySqlConnection(Global_Connect.ConString)
+                con.Open()
                 Dim maxNo = CInt(MySqlHelper.ExecuteScalar(con, "select coalesce(max(no),0) from ak_bukujurnal"))
                 _NoJurnalTerakhir = Math.Max(maxNo, _NoJurnalTerakhir) + 1
             End Using

@@ -48,7 +48,7 @@ Public Class JurnalManualFrm
         NoJur = NoJurnal()
         ' A zero from NoJurnal means no journal number was made, so nothing is inserted and only
         ' the error is shown.
-        If NoJurnal() = 0 Then
+        If NoJur = 0 Then
             MessageBox.Show("Gagal Membuat Jurnal", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Sqls = "Insert Into ak_bukujurnal set no=@no,tanggal=@tanggal,noreferensi=@noreferensi,

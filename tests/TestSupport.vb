@@ -25,12 +25,14 @@ Public Module TestDb
 
     Public Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using con As New MySqlConnection(Global_Connect.ConString)
+            con.Open()
             Return MySqlHelper.ExecuteScalar(con, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
         End Using
     End Function
 
     Public Sub Exec(sql As String, ParamArray values() As Object)
         Using con As New MySqlConnection(Global_Connect.ConString)
+            con.Open()
             MySqlHelper.ExecuteNonQuery(con, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
         End Using
     End Sub
