@@ -1,6 +1,6 @@
 ' Stands in for Syncfusion.Windows.Forms.Tools.AutoComplete (+ AutoCompleteItemEventArgs and the
 ' column info of its Columns). Typing in a control attached with SetAutoComplete lists the rows of
-' DataSource (a DataTable or DataView) whose matching columns (all columns when none is marked
+' DataSource (a DataTable) whose matching columns (all columns when none is marked
 ' MatchingColumn) contain the text, case-insensitive, in a list under the control on its form.
 ' Click, or Enter on the highlighted row, chooses one: the control gets the row's matching-column
 ' value and AutoCompleteItemSelected is raised with ItemArray = the row's values in column order.
@@ -21,13 +21,9 @@ Namespace Syncfusion.Windows.Forms.Tools
     Public Class AutoCompleteDataColumnInfo
         Public Sub New(columnName As String)
             Me.ColumnName = columnName
-            ColumnHeaderText = columnName
         End Sub
-        Public Property ColumnName As String
-        Public Property ColumnHeaderText As String
+        Public ReadOnly Property ColumnName As String
         Public Property MatchingColumn As Boolean
-        Public Property Visible As Boolean = True
-        Public Property Width As Integer = 120
     End Class
 
     Public Class AutoComplete
@@ -60,8 +56,7 @@ Namespace Syncfusion.Windows.Forms.Tools
 
         Private ReadOnly Property Table As DataTable
             Get
-                Dim v = TryCast(DataSource, DataView)
-                Return If(v IsNot Nothing, v.Table, TryCast(DataSource, DataTable))
+                Return TryCast(DataSource, DataTable)
             End Get
         End Property
 
@@ -74,15 +69,8 @@ Namespace Syncfusion.Windows.Forms.Tools
             Next
         End Sub
 
+        ''' <summary>Attaches the list to ctl; every mode the forms use suggests the same way.</summary>
         Public Sub SetAutoComplete(ctl As Control, mode As AutoCompleteModes)
-            If mode = AutoCompleteModes.Disabled Then
-                If _attached.Remove(ctl) Then
-                    RemoveHandler ctl.TextChanged, AddressOf TargetTextChanged
-                    RemoveHandler ctl.KeyDown, AddressOf TargetKeyDown
-                    RemoveHandler ctl.Leave, AddressOf FocusLeft
-                End If
-                Return
-            End If
             _target = ctl
             If Not _attached.Add(ctl) Then Return
             AddHandler ctl.TextChanged, AddressOf TargetTextChanged
@@ -97,7 +85,7 @@ Namespace Syncfusion.Windows.Forms.Tools
         End Function
 
         ''' <summary>The rows offered for this text.</summary>
-        Public Function FindMatches(text As String) As List(Of DataRow)
+        Private Function FindMatches(text As String) As List(Of DataRow)
             Dim t = Table, needle = If(text, "").Trim()
             If t Is Nothing OrElse needle = "" Then Return New List(Of DataRow)
             Dim cols = MatchColumns(t)
@@ -142,21 +130,19 @@ Namespace Syncfusion.Windows.Forms.Tools
             End If
             If _list.Parent IsNot host Then host.Controls.Add(_list)
             Dim t = rows(0).Table
-            Dim cols = t.Columns.Cast(Of DataColumn)().Select(Function(c) New With {.Col = c,
-                .Info = Columns.FirstOrDefault(Function(i) i.ColumnName = c.ColumnName)}).
-                Where(Function(x) x.Info Is Nothing OrElse x.Info.Visible).ToList()
+            Dim cols = t.Columns.Cast(Of DataColumn)().ToList()
             _list.BeginUpdate()
             _list.Items.Clear()
             _list.Columns.Clear()
             If ItemFont IsNot Nothing Then _list.Font = ItemFont
             _list.HeaderStyle = If(ShowColumnHeader, ColumnHeaderStyle.Nonclickable, ColumnHeaderStyle.None)
             For Each c In cols
-                _list.Columns.Add(If(c.Info?.ColumnHeaderText, c.Col.ColumnName), If(c.Info?.Width, 120))
+                _list.Columns.Add(c.ColumnName, 120)
             Next
             For Each r In rows.Take(MaxShown)
-                Dim it As New ListViewItem(Convert.ToString(r(cols(0).Col))) With {.Tag = r}
+                Dim it As New ListViewItem(Convert.ToString(r(cols(0)))) With {.Tag = r}
                 For Each c In cols.Skip(1)
-                    it.SubItems.Add(Convert.ToString(r(c.Col)))
+                    it.SubItems.Add(Convert.ToString(r(c)))
                 Next
                 _list.Items.Add(it)
             Next

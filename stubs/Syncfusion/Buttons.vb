@@ -18,7 +18,7 @@ Namespace Syncfusion.WinForms.Controls
     Public Class SfButton
         Inherits Button
 
-        ''' <summary>Colours set through Style apply to the button itself.</summary>
+        ''' <summary>The colour set through Style applies to the button itself.</summary>
         Public Class ButtonStyle
             Private ReadOnly _owner As Control
             Friend Sub New(owner As Control)
@@ -30,14 +30,6 @@ Namespace Syncfusion.WinForms.Controls
                 End Get
                 Set(value As Color)
                     _owner.BackColor = value
-                End Set
-            End Property
-            Public Property ForeColor As Color
-                Get
-                    Return _owner.ForeColor
-                End Get
-                Set(value As Color)
-                    _owner.ForeColor = value
                 End Set
             End Property
         End Class
@@ -55,7 +47,6 @@ Namespace Syncfusion.Windows.Forms.Tools
         Inherits CheckBox
         Implements ISupportInitialize
         Public Property BeforeTouchSize As Size
-        Public Property ThemeName As String
         Public Property IntValue As Integer
             Get
                 Return If(Checked, 1, 0)

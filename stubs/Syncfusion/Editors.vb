@@ -12,8 +12,7 @@ Namespace Syncfusion.Windows.Forms.Tools
 
         Public Enum theme
             [Default] = 0
-            Metro
-            Office2016
+            Metro = 1
         End Enum
 
         Public Property BeforeTouchSize As Size
@@ -306,7 +305,7 @@ Namespace Syncfusion.Windows.Forms.Tools
             Reposition()
         End Sub
 
-        Public Sub Reposition()
+        Private Sub Reposition()
             If _ctl Is Nothing Then Return
             If _ctl.Parent IsNot Nothing AndAlso Parent IsNot _ctl.Parent Then _ctl.Parent.Controls.Add(Me)
             Dim x = _dx, y = _dy

@@ -9,8 +9,6 @@ Namespace Syncfusion.Windows.Forms
         Inherits Form
         Public Property CaptionAlign As HorizontalAlignment
         Public Property CaptionFont As Font
-        Public Property CaptionBarColor As Color
-        Public Property CaptionForeColor As Color
         Public Property ShowMaximizeBox As Boolean
             Get
                 Return MaximizeBox
@@ -66,9 +64,6 @@ Namespace Syncfusion.Windows.Forms.Tools
                 If value IsNot Nothing Then value.IsMdiContainer = True
             End Set
         End Property
-        Public Sub AttachToMdiContainer(form As Form)
-            AttachedTo = form
-        End Sub
         Public Property CloseButtonBackColor As Color
         Public Property CloseButtonToolTip As String
         Public Property DropDownButtonToolTip As String
@@ -107,6 +102,12 @@ Namespace Syncfusion.Windows.Forms.Tools
         End Sub
         Public Property BeforeTouchSize As Size
         Public Property ThemesEnabled As Boolean
+        ''' <summary>An AutoSize panel fits its text's width but stays as tall as the bar, so its
+        ''' text is centred like the others' and not clipped below.</summary>
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Dim s = MyBase.GetPreferredSize(proposedSize)
+            Return New Size(s.Width, Math.Max(s.Height, If(Parent Is Nothing, 0, Parent.DisplayRectangle.Height - Margin.Vertical)))
+        End Function
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

@@ -9,24 +9,19 @@ Namespace Syncfusion.Windows.Forms.Tools
     Public Class ToolStripEx
         Inherits ToolStrip
         Public Enum ColorScheme
-            Blue = 0
-            Silver
-            Black
-            Managed
+            Silver = 1
         End Enum
         Public Sub New()
             MyBase.New()
         End Sub
         Public Property Office12Mode As Boolean
         Public Property Image As Image
-        Public Property ThemeName As String
     End Class
 
-    ''' <summary>A group of items inside a ribbon strip (declared by the designer, kept as an
-    ''' item holding other items).</summary>
+    ''' <summary>A group of items inside a ribbon strip: MDI's designer declares one and never
+    ''' creates it, so only the type is needed.</summary>
     Public Class ToolStripPanelItem
         Inherits ToolStripItem
-        Public ReadOnly Property Items As New List(Of ToolStripItem)
     End Class
 
     ''' <summary>A ribbon tab: its header button, and the Panel shown when it is selected.</summary>
