@@ -85,7 +85,7 @@ Namespace Syncfusion.Windows.Forms.Tools
         End Function
 
         ''' <summary>The rows offered for this text.</summary>
-        Private Function FindMatches(text As String) As List(Of DataRow)
+        Public Function FindMatches(text As String) As List(Of DataRow)
             Dim t = Table, needle = If(text, "").Trim()
             If t Is Nothing OrElse needle = "" Then Return New List(Of DataRow)
             Dim cols = MatchColumns(t)
