@@ -8,4 +8,10 @@ dotnet build tests/Evnovel.Tests.vbproj -v q -nologo -clp:ErrorsOnly
 # server.txt, Report\ and ReportTemp\ as it does when the program runs.
 out=tests/bin/Debug/net48
 cp "$(dirname "$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)")"/* "$out"/
-MONO_IOMAP=all mono "$out/xunit.console.exe" "$out/Evnovel.Tests.dll" -noshadow -parallel none -noappdomain
+set +e
+MONO_IOMAP=all mono "$out/xunit.console.exe" "$out/Evnovel.Tests.dll" -noshadow -parallel none -noappdomain | tee "$out/xunit.log"
+status=${PIPESTATUS[0]}
+# xunit's summary as the plain closing line: N passed, N failed, N skipped
+sed -n 's/.*Total: \([0-9]*\), Errors: [0-9]*, Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3/p' "$out/xunit.log" |
+  while read -r total failed skipped; do echo "$((total - failed - skipped)) passed, $failed failed, $skipped skipped"; done
+exit "$status"
