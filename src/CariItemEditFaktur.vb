@@ -1,25 +1,20 @@
 ''' <summary>
-''' Lists the order_customer_dtl lines of the order whose number EditFaktur passes in Text, all of
-''' them selected, and adds the selected ones to EditFaktur.DGOrder as new lines: nothing received
-''' on this invoice yet, dno_order = that order.
+''' CariItemFaktur for EditFaktur: lists the lines of the order whose number EditFaktur passes in
+''' Text, and adds the selected ones to EditFaktur.DGOrder as new lines: nothing received on this
+''' invoice yet, dno_order = that order.
 ''' </summary>
 Public Class CariItemEditFaktur
-    Private Sub CariItemEditFaktur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        DGItem.DataSource = CariItemFaktur.ItemOrder(Me.Text)
+    Inherits CariItemFaktur
+
+    Public Sub New()
+        Name = "CariItemEditFaktur"
     End Sub
 
-    Private Sub CariItemEditFaktur_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        DGItem.SelectAll()
-    End Sub
+    Protected Overrides Function NoOrderDicari() As String
+        Return Me.Text
+    End Function
 
-    Private Sub CariItemEditFaktur_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
-    End Sub
-
-    Private Sub PilihBtn_Click(sender As Object, e As EventArgs) Handles PilihBtn.Click
-        For Each r As DataGridViewRow In DGItem.Rows
-            If r.Selected Then CariItemFaktur.TambahItem(EditFaktur.DGOrder, r, 0)
-        Next
-        Me.Close()
+    Protected Overrides Sub TambahTerpilih(r As DataGridViewRow)
+        TambahItem(EditFaktur.DGOrder, r, 0)
     End Sub
 End Class

@@ -6,8 +6,13 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class CariItemFaktur
     Private Sub CariItemFaktur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        DGItem.DataSource = ItemOrder(FakturPenjualanFrm.NoOrder.Text)
+        DGItem.DataSource = ItemOrder(NoOrderDicari())
     End Sub
+
+    ''' <summary>The order whose lines are listed: FakturPenjualanFrm's (CariItemEditFaktur: its own Text).</summary>
+    Protected Overridable Function NoOrderDicari() As String
+        Return FakturPenjualanFrm.NoOrder.Text
+    End Function
 
     Private Sub CariItemFaktur_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         DGItem.SelectAll()
@@ -19,9 +24,14 @@ Public Class CariItemFaktur
 
     Private Sub PilihBtn_Click(sender As Object, e As EventArgs) Handles PilihBtn.Click
         For Each r As DataGridViewRow In DGItem.Rows
-            If r.Selected Then TambahItem(FakturPenjualanFrm.DGOrder, r, r.Cells(7).Value)
+            If r.Selected Then TambahTerpilih(r)
         Next
         Me.Close()
+    End Sub
+
+    ''' <summary>One selected line onto FakturPenjualanFrm.DGOrder, its qty terima the order line's qty kirim.</summary>
+    Protected Overridable Sub TambahTerpilih(r As DataGridViewRow)
+        TambahItem(FakturPenjualanFrm.DGOrder, r, r.Cells(7).Value)
     End Sub
 
     ''' <summary>

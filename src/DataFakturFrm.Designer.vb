@@ -26,7 +26,7 @@ Partial Class DataFakturFrm
         Me.AutoLabel1 = New Syncfusion.Windows.Forms.Tools.AutoLabel()
         Me.CariTxt = New Syncfusion.Windows.Forms.Tools.TextBoxExt()
         Me.TampilBtn = New Syncfusion.Windows.Forms.ButtonAdv()
-        Me.EditBtn = New Syncfusion.Windows.Forms.ButtonAdv()
+        Me.BukaBtn = New Syncfusion.Windows.Forms.ButtonAdv()
         Me.DGFaktur = New System.Windows.Forms.DataGridView()
         Me.Panel1.SuspendLayout()
         CType(Me.CariTxt, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -38,7 +38,7 @@ Partial Class DataFakturFrm
         Me.Panel1.Controls.Add(Me.AutoLabel1)
         Me.Panel1.Controls.Add(Me.CariTxt)
         Me.Panel1.Controls.Add(Me.TampilBtn)
-        Me.Panel1.Controls.Add(Me.EditBtn)
+        Me.Panel1.Controls.Add(Me.BukaBtn)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = "Panel1"
@@ -74,14 +74,14 @@ Partial Class DataFakturFrm
         Me.TampilBtn.TabIndex = 2
         Me.TampilBtn.Text = "Tampil"
         '
-        'EditBtn
+        'BukaBtn
         '
-        Me.EditBtn.BeforeTouchSize = New System.Drawing.Size(110, 27)
-        Me.EditBtn.Location = New System.Drawing.Point(500, 9)
-        Me.EditBtn.Name = "EditBtn"
-        Me.EditBtn.Size = New System.Drawing.Size(110, 27)
-        Me.EditBtn.TabIndex = 3
-        Me.EditBtn.Text = "Edit Faktur"
+        Me.BukaBtn.BeforeTouchSize = New System.Drawing.Size(110, 27)
+        Me.BukaBtn.Location = New System.Drawing.Point(500, 9)
+        Me.BukaBtn.Name = "BukaBtn"
+        Me.BukaBtn.Size = New System.Drawing.Size(110, 27)
+        Me.BukaBtn.TabIndex = 3
+        Me.BukaBtn.Text = "Edit Faktur"
         '
         'DGFaktur
         '
@@ -119,6 +119,6 @@ Partial Class DataFakturFrm
     Friend WithEvents AutoLabel1 As Syncfusion.Windows.Forms.Tools.AutoLabel
     Friend WithEvents CariTxt As Syncfusion.Windows.Forms.Tools.TextBoxExt
     Friend WithEvents TampilBtn As Syncfusion.Windows.Forms.ButtonAdv
-    Friend WithEvents EditBtn As Syncfusion.Windows.Forms.ButtonAdv
+    Friend WithEvents BukaBtn As Syncfusion.Windows.Forms.ButtonAdv
     Friend WithEvents DGFaktur As DataGridView
 End Class

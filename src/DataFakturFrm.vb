@@ -28,14 +28,19 @@ Public Class DataFakturFrm
         Return dt
     End Function
 
-    Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click, DGFaktur.DoubleClick
+    Private Sub BukaBtn_Click(sender As Object, e As EventArgs) Handles BukaBtn.Click, DGFaktur.DoubleClick
         If DGFaktur.CurrentRow Is Nothing Then Exit Sub
+        BukaFaktur(DGFaktur.CurrentRow.Cells(0).Value)
+    End Sub
+
+    ''' <summary>The chosen invoice (BukaBtn or a double click) opens in EditFaktur; CetakFaktur shows it instead.</summary>
+    Protected Overridable Sub BukaFaktur(NoFaktur As String)
         Dim hdr As New DataTable
         Dim dtl As New DataTable
         Using DBX As New Mysql_class
             Dim cmd As New MySqlCommand("select a.*,b.no_ordersup from faktur_jual a left join order_sup b on b.no_order=a.no_order
                 where a.no_faktur=@no_faktur", DBX.MySqlKoneksi)
-            cmd.Parameters.AddWithValue("@no_faktur", DGFaktur.CurrentRow.Cells(0).Value)
+            cmd.Parameters.AddWithValue("@no_faktur", NoFaktur)
             Dim da As New MySqlDataAdapter(cmd)
             da.Fill(hdr)
             ' One value per DGOrder column: the invoice's quantity is both CQtyTerima and CInputQty,

@@ -96,7 +96,7 @@ Public Class FakturTests
             df.CariTxt.Text = NoFakturUji
             df.TampilBtn.PerformClick()
             df.DGFaktur.CurrentCell = df.DGFaktur(0, 0)
-            df.EditBtn.PerformClick()
+            df.BukaBtn.PerformClick()
             Dim ef = Global.Evnovel.My.MyProject.Forms.EditFaktur
             Assert.False(ef.IsLoading)
             Assert.Equal("SJ-T7-1", ef.no_suratjalan.Text)
@@ -152,7 +152,7 @@ Public Class FakturTests
                     Next
                     f.Close()
                 End Sub}
-                cf.CetakBtn.PerformClick()
+                cf.BukaBtn.PerformClick()
                 Assert.Equal({"Nota Faktur"}, d.Seen)
             End Using
             Assert.Equal({"Faktur", "DataSet1 (1 rows)", NoFakturUji & "|BRG-A|4|48|43200.00"}, tampil)
