@@ -24,15 +24,11 @@ Public Module TestDb
     End Sub
 
     Public Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using con As New MySqlConnection(Global_Connect.ConString)
-            Return MySqlHelper.ExecuteScalar(con, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
-        End Using
+        Return MySqlHelper.ExecuteScalar(Global_Connect.ConString, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
     End Function
 
     Public Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New MySqlConnection(Global_Connect.ConString)
-            MySqlHelper.ExecuteNonQuery(con, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
-        End Using
+        MySqlHelper.ExecuteNonQuery(Global_Connect.ConString, sql, values.Select(Function(v, i) New MySqlParameter("p" & i, v)).ToArray())
     End Sub
 End Module
 
