@@ -39,7 +39,8 @@ Public Class BackupRestoreFrm
         End Using
         Me.Cursor = Cursors.Default
         MessageBox.Show("Database Telah Berhasil Di Restore", "Restore Berhasil", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Dispose()
+        ' Close, not Dispose: under Mono a dialog disposed while shown leaves MDI disabled.
+        Close()
     End Sub
 
     Private Sub ButtonAdv1_Click(sender As Object, e As EventArgs) Handles ButtonAdv1.Click

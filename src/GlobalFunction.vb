@@ -100,7 +100,8 @@ Public Module globalMod
 
     ''' <summary>
     ''' Dumps the database into the folder stored in backup. auto is the closing backup of MDI, which
-    ''' shows no notice.
+    ''' shows no notice. The notice is not modal: under Mono a modal form that disposes itself (its
+    ''' timer does) leaves the forms it disabled disabled.
     ''' </summary>
     Public Sub BackupAll(ByVal auto As Boolean)
         Using con As New MySqlConnection(Global_Connect.ConString)
@@ -115,7 +116,7 @@ Public Module globalMod
         If Not auto Then
             Dim notice As New messageB
             notice.Timer1.Start()
-            notice.ShowDialog()
+            notice.Show()
         End If
     End Sub
 End Module

@@ -22,10 +22,11 @@ Public Class LoginFrm
 
             End If
 
-            Close()
+            ' Before Close(): under Mono a dialog shown after it ends at once and this one's loop never does.
             If Me.Text = "Rubah Login" Then
                 UserFrm.ShowDialog()
             End If
+            Close()
 
         Else
             MessageBox.Show("Username dan Password Tidak Sesuai", "Cek Username dan Password", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -73,7 +74,8 @@ Public Class LoginFrm
         If Me.Text = "Login Form" Then
             Application.Exit()
         Else
-            MyBase.Dispose()
+            ' Close, not Dispose: under Mono a dialog disposed while shown leaves MDI disabled.
+            Close()
 
         End If
 

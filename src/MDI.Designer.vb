@@ -659,7 +659,7 @@ Partial Class MDI
         Me.ToolStripEx8.ForeColor = System.Drawing.Color.MidnightBlue
         Me.ToolStripEx8.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStripEx8.Image = Nothing
-        Me.ToolStripEx8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResetDataTS, Me.BackupDataTS, Me.ToolStripButton1})
+        Me.ToolStripEx8.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResetDataTS, Me.BackupDataTS, Me.ToolStripButton1, Me.RubahTools})
         Me.ToolStripEx8.Location = New System.Drawing.Point(0, 1)
         Me.ToolStripEx8.Name = "ToolStripEx8"
         Me.ToolStripEx8.Office12Mode = False
