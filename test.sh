@@ -8,6 +8,8 @@ dotnet build tests/Evnovel.Tests.vbproj -v q -nologo -clp:ErrorsOnly
 # server.txt, Report\ and ReportTemp\ as it does when the program runs.
 out=tests/bin/Debug/net48
 cp "$(dirname "$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)")"/* "$out"/
+# Mono's file dialogs fall back to the Desktop folder when their last folder is gone.
+mkdir -p "$HOME/Desktop"
 set +e
 MONO_IOMAP=all mono "$out/xunit.console.exe" "$out/Evnovel.Tests.dll" -noshadow -parallel none -noappdomain | tee "$out/xunit.log"
 status=${PIPESTATUS[0]}
