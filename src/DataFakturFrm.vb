@@ -44,9 +44,9 @@ Public Class DataFakturFrm
             Dim da As New MySqlDataAdapter(cmd)
             da.Fill(hdr)
             ' One value per DGOrder column: the invoice's quantity is both CQtyTerima and CInputQty,
-            ' CQtySisa is what the order still lacks.
+            ' CQtySisa is what the order still lacks. CJumlahHargaSup is filled below.
             cmd.CommandText = "select a.kodebrg,a.namabrg,a.harga,a.diskon_customer,a.harga_stdiskon,a.qtyorder,coalesce(c.qtysisa,0),
-                a.qtyterima,a.qtyterima,a.subtotal,null,a.satuan,a.diskonrp,a.subtotalsup,a.isiperdos,null,a.dno_order
+                a.qtyterima,a.qtyterima,a.subtotal,null,a.satuan,a.diskonrp,null,a.isiperdos,null,a.dno_order
                 from faktur_jual_dtl a inner join faktur_jual b on b.no_faktur=a.no_faktur
                 left join order_customer_dtl c on c.no_order=b.no_order and c.kodebrg=a.kodebrg
                 where a.no_faktur=@no_faktur order by a.id"
@@ -71,7 +71,9 @@ Public Class DataFakturFrm
             .SupplCombo.Text = h("supplier")
             .DGOrder.Rows.Clear()
             For Each r As DataRow In dtl.Rows
-                .DGOrder.Rows.Add(r.ItemArray)
+                Dim i = .DGOrder.Rows.Add(r.ItemArray)
+                ' As Faktur and Edit Faktur work it out: the supplier discount on qty x harga x isiperdos.
+                .DGOrder.Item("CJumlahHargaSup", i).Value = HitungDiskonFl(r("diskonrp").ToString, r("qtyterima") * r("harga") * r("isiperdos"))
             Next
             .IsLoading = False
             .HitungTotal()

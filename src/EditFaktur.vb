@@ -411,20 +411,20 @@ Public Class EditFaktur
         CMD.Parameters("@cors").Value = idcustomer.Text
 
         ' With sales of 100,000 and a purchase of 80,000, inventory is credited 80,000 and
-        ' 1-20-001 is debited 100,000.
+        ' 1-30-001 is debited 100,000.
         CMD.Parameters("@no_akun").Value = noaakuninventory
         CMD.Parameters("@debit").Value = 0.0
         CMD.Parameters("@kredit").Value = debit_persediaan
         CMD.ExecuteNonQuery()
 
-        CMD.Parameters("@no_akun").Value = "1-20-001"
+        CMD.Parameters("@no_akun").Value = "1-30-001"
         CMD.Parameters("@debit").Value = kredit_pendapatan
         CMD.Parameters("@kredit").Value = 0.0
         CMD.ExecuteNonQuery()
 
 
-        ' Account 1-30-001 is debited with the sales total only when the sales and purchase totals
-        ' differ. With equal totals, that line keeps its stored values.
+        ' When the sales and purchase totals differ, 1-30-001 is set again to the same sales total
+        ' as above.
         If kredit_pendapatan <> debit_persediaan Then
             CMD.Parameters("@no_akun").Value = "1-30-001"
             CMD.Parameters("@debit").Value = kredit_pendapatan

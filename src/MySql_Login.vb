@@ -22,6 +22,11 @@ Public Class Mysql_class
 
     Public ReadOnly Property PeriodeAkun() As PeriodeAk
         Get
+            ' Read before any other use of the connection, the open period is loaded here.
+            If Not _periodeLoaded Then
+                _periodeLoaded = True
+                PeriodeAktif()
+            End If
             Return _PeriodeAkun
         End Get
     End Property

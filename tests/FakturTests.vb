@@ -27,6 +27,17 @@ Public Class FakturTests
         TestDb.Exec("insert into history_terima (nofaktur,sisa,totalorder) values (@p0,43200,43200)", NoFakturUji)
     End Sub
 
+    ''' <summary>Edit Faktur from the ribbon, through DataFakturFrm, with the invoice open.</summary>
+    Private Shared Function BukaEditFaktur(mdi As MDI) As EditFaktur
+        mdi.EdFT.PerformClick()
+        Dim df = Global.Evnovel.My.MyProject.Forms.DataFakturFrm
+        df.CariTxt.Text = NoFakturUji
+        df.TampilBtn.PerformClick()
+        df.DGFaktur.CurrentCell = df.DGFaktur(0, 0)
+        df.BukaBtn.PerformClick()
+        Return Global.Evnovel.My.MyProject.Forms.EditFaktur
+    End Function
+
     Private Shared Sub Jawab(f As Form)
         Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK" OrElse x.Text.Replace("&", "") = "Yes")
         If b IsNot Nothing Then b.PerformClick() Else f.Close()
@@ -91,13 +102,7 @@ Public Class FakturTests
         Dim mdi As New MDI
         Try
             mdi.Show()
-            mdi.EdFT.PerformClick()
-            Dim df = Global.Evnovel.My.MyProject.Forms.DataFakturFrm
-            df.CariTxt.Text = NoFakturUji
-            df.TampilBtn.PerformClick()
-            df.DGFaktur.CurrentCell = df.DGFaktur(0, 0)
-            df.BukaBtn.PerformClick()
-            Dim ef = Global.Evnovel.My.MyProject.Forms.EditFaktur
+            Dim ef = BukaEditFaktur(mdi)
             Assert.False(ef.IsLoading)
             Assert.Equal("SJ-T7-1", ef.no_suratjalan.Text)
             Assert.Equal(NoOrder, ef.DGOrder("dno_order", 0).Value)
@@ -125,6 +130,47 @@ Public Class FakturTests
             Assert.Equal("60000.00/54000.00", TestDb.Scalar("select concat(total_order,'/',total_beli) from faktur_jual where no_faktur=@p0", NoFakturUji))
             Assert.Equal(54000D, CDec(TestDb.Scalar("select kredit from ak_bukujurnal where noreferensi='SJ-T7-1' and no_akun='2-10-001'")))
             Assert.Equal(60000D, CDec(TestDb.Scalar("select sisa from history_terima where nofaktur=@p0", NoFakturUji)))
+            ' Opened and saved again unchanged, the supplier side keeps its total.
+            ef = BukaEditFaktur(mdi)
+            Assert.Equal(54000D, ef.TotalHargaSup.DecimalValue)
+            Using d As New Dialogs With {.OnDialog = AddressOf Jawab}
+                ef.SimpanBtn.PerformClick()
+            End Using
+            Assert.Equal("54000.00/54000.00", TestDb.Scalar("select concat(a.total_beli,'/',b.kredit) from faktur_jual a, ak_bukujurnal b where b.noreferensi='SJ-T7-1' and b.no_akun='2-10-001'"))
+        Finally
+            mdi.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>An invoice without discounts lowered in Edit Faktur: the receivable 1-30-001 follows the new amount and the journal stays balanced.</summary>
+    <Fact>
+    Public Sub EditFakturTanpaDiskonJurnalSeimbang()
+        SiapkanOrder()
+        TestDb.Exec("insert into faktur_jual (no_faktur,no_suratjalan,no_order,tgl_order,idcustomer,namatoko,contact,alamat,telp,total_order,tgl_jatuhtempo,term,idsupplier,supplier,total_beli)
+                     values (@p1,'SJ-T7-2',@p0,curdate(),'CS000701','Toko Uji','Budi','Jl. Uji 1','0812',6000,curdate()+interval 14 day,14,'SP000701','Supplier Uji',6000)", NoOrder, NoFakturUji)
+        TestDb.Exec("insert into faktur_jual_dtl (no_faktur,kodebrg,namabrg,qtyorder,qtyterima,harga,diskon_customer,harga_stdiskon,diskonrp,subtotal,satuan,isiperdos,subtotalsup,dno_order)
+                     values (@p1,'BRG-B','Barang B',2,2,500,'',500,'',6000,'Dos',6,6000,@p0)", NoOrder, NoFakturUji)
+        TestDb.Exec("update order_customer_dtl set qtykirim=2,qtysisa=0 where kodebrg='BRG-B'")
+        ' The six lines Faktur posts: purchase on the delivery note, sale on the invoice.
+        Dim jurnal = "insert into ak_bukujurnal (no,tanggal,noreferensi,no_akun,debit,kredit) values (1,curdate(),@p0,@p1,@p2,@p3)"
+        TestDb.Exec(jurnal, "SJ-T7-2", "1-40-001", 6000, 0)
+        TestDb.Exec(jurnal, "SJ-T7-2", "2-10-001", 0, 6000)
+        TestDb.Exec(jurnal, "SJ-T7-2", "5-10-001", 6000, 0)
+        TestDb.Exec(jurnal, NoFakturUji, "1-40-001", 0, 6000)
+        TestDb.Exec(jurnal, NoFakturUji, "1-30-001", 6000, 0)
+        TestDb.Exec(jurnal, NoFakturUji, "4-10-001", 0, 6000)
+        Dim mdi As New MDI
+        Try
+            mdi.Show()
+            Dim ef = BukaEditFaktur(mdi)
+            Using d As New Dialogs With {.OnDialog = AddressOf Jawab}
+                ef.DGOrder("CInputQty", 0).Value = "1"
+                Assert.Equal(3000D, ef.TotalCustomer.DecimalValue)
+                ef.SimpanBtn.PerformClick()
+                Assert.Contains("Faktur Tersimpan", d.Seen)
+            End Using
+            Assert.Equal(3000D, CDec(TestDb.Scalar("select debit from ak_bukujurnal where noreferensi=@p0 and no_akun='1-30-001'", NoFakturUji)))
+            Assert.Equal("9000.00/9000.00", TestDb.Scalar("select concat(sum(debit),'/',sum(kredit)) from ak_bukujurnal"))
         Finally
             mdi.Dispose()
         End Try

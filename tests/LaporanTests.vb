@@ -41,7 +41,8 @@ Public Class LaporanTests
             frm.Show()
             Assert.Equal({"4-10-001=1000"}, Rows(frm.ReportViewer1, "DataSet2"))
             Assert.Equal({"5-10-001=800"}, Rows(frm.ReportViewer1, "DataSet3"))
-            Assert.Equal(200D, CDec(TestDb.Scalar("select laba from ak_labadtl where no_akun='3-10-003'")))
+            ' Stored under the open period on the first showing; no periode-0 row.
+            Assert.Equal(Now.ToString("yyyyMM") & "=200.00", TestDb.Scalar("select group_concat(concat(periode,'=',laba)) from ak_labadtl where no_akun='3-10-003'"))
         End Using
     End Sub
 
