@@ -27,17 +27,24 @@ Public Class BackupRestoreFrm
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
-        'untuk restore database
-        Using ConRestore As New MySqlConnection(varConString)
-            ConRestore.Open()
-            Dim ComRestore As New MySqlCommand
-            ComRestore.Connection = ConRestore
-            ' MySqlBackup works through this command, so the command needs the open connection
-            ' before the import.
-            Dim MysqlRestore As New MySqlBackup(ComRestore)
-            MysqlRestore.ImportFromFile(fullpath)
-        End Using
-        Me.Cursor = Cursors.Default
+        Try
+            'untuk restore database
+            Using ConRestore As New MySqlConnection(varConString)
+                ConRestore.Open()
+                Dim ComRestore As New MySqlCommand
+                ComRestore.Connection = ConRestore
+                ' MySqlBackup works through this command, so the command needs the open connection
+                ' before the import.
+                Dim MysqlRestore As New MySqlBackup(ComRestore)
+                MysqlRestore.ImportFromFile(fullpath)
+            End Using
+        Catch ex As Exception
+            Log.Error(ex, "Restore database gagal")
+            MessageBox.Show(ex.Message, "Restore Gagal", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
         MessageBox.Show("Database Telah Berhasil Di Restore", "Restore Berhasil", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' Close, not Dispose: under Mono a dialog disposed while shown leaves MDI disabled.
         Close()
@@ -45,7 +52,9 @@ Public Class BackupRestoreFrm
 
     Private Sub ButtonAdv1_Click(sender As Object, e As EventArgs) Handles ButtonAdv1.Click
         'pilih lokasi backup untuk backup otomatis event tutup
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         FolderBrowserDialog1.ShowNewFolderButton = True
         TextBoxExt1.Text = FolderBrowserDialog1.SelectedPath
         ' This update has no where clause, so every row of backup gets the new folder.
