@@ -126,7 +126,7 @@ Public Class BarangClass
             cmd.Dispose()
             MySqlAdapter_Store.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show("Error" + ex.Message)
         End Try
     End Sub
 
