@@ -36,10 +36,10 @@ Public Class CariOrder
                         and status_order='ORDER SUPPLIER'"
 
             Dim cmd0 = New MySqlCommand(vSql, DBX.MySqlKoneksi)
-            ' Wildcards on both sides make this a partial match on the customer id, so "1" also
-            ' matches "10" and "21", and empty text lists every customer's orders in ORDER
-            ' SUPPLIER status.
-            cmd0.Parameters.AddWithValue("@cari", "%" & Xcari & "%")
+            ' The caller supplies any wildcards; TampilBtn wraps the text in them for a partial
+            ' match on the customer id, so "1" also matches "10" and "21", and empty text lists
+            ' every customer's orders in ORDER SUPPLIER status.
+            cmd0.Parameters.AddWithValue("@cari", Xcari)
             Dim da0 = New MySqlDataAdapter(cmd0)
             Dim dtx = New DataTable
             da0.Fill(dtx)
@@ -57,7 +57,7 @@ Public Class CariOrder
     End Sub
 
     Private Sub TampilBtn_Click(sender As Object, e As EventArgs) Handles TampilBtn.Click
-        Tampil(CariCustomer.Text)
+        Tampil("%" & CariCustomer.Text & "%")
     End Sub
 
     Private Sub HasilCari()
