@@ -143,6 +143,7 @@ Public Class CustomerClass
         End With
 
         q.ExecuteNonQuery()
+        q.Dispose()
     End Sub
 
     ''' <summary>
@@ -228,14 +229,14 @@ FROM customer where customer.IdCustomer=@idcustomer"
         Da.Fill(dtCari)
 
         idcustomerC = dtCari(0)("idcustomer")
-        namaTokoC = dtCari(0)("namatoko")
-        contactC = dtCari(0)("contact")
-        telpC = dtCari(0)("telp")
-        rekBankC = dtCari(0)("rekbank")
-        bankC = dtCari(0)("bank")
-        anBankC = dtCari(0)("anbank")
-        jatuhTempoC = dtCari(0)("jatuhtempo")
-        alamatC = dtCari(0)("alamat")
+        namaTokoC = If(IsDBNull(dtCari(0)("namatoko")), Nothing, dtCari(0)("namatoko"))
+        contactC = If(IsDBNull(dtCari(0)("contact")), Nothing, dtCari(0)("contact"))
+        telpC = If(IsDBNull(dtCari(0)("telp")), Nothing, dtCari(0)("telp"))
+        rekBankC = If(IsDBNull(dtCari(0)("rekbank")), Nothing, dtCari(0)("rekbank"))
+        bankC = If(IsDBNull(dtCari(0)("bank")), Nothing, dtCari(0)("bank"))
+        anBankC = If(IsDBNull(dtCari(0)("anbank")), Nothing, dtCari(0)("anbank"))
+        jatuhTempoC = If(IsDBNull(dtCari(0)("jatuhtempo")), 0, dtCari(0)("jatuhtempo"))
+        alamatC = If(IsDBNull(dtCari(0)("alamat")), Nothing, dtCari(0)("alamat"))
         sqlAdapter.Dispose()
         Da.Dispose()
     End Sub
