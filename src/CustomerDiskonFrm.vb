@@ -1,6 +1,7 @@
 Imports Syncfusion.Windows.Forms
 Public Class CustomerDiskonFrm
     Dim Dcustomer As New CustomerClass
+    Dim idCustomerTampil As String = ""
     Private Sub AcCustomer_AutoCompleteItemSelected(sender As Object, args As Tools.AutoCompleteItemEventArgs) Handles AcCustomer.AutoCompleteItemSelected
         ' ItemArray follows the column order of the query in Load: idcustomer, namatoko, contact,
         ' telp.
@@ -16,8 +17,8 @@ Public Class CustomerDiskonFrm
     Private Sub CustomerDiskonFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AcCustomer.DataSource = Dcustomer.CustomDt("select idcustomer,namatoko,contact,telp from customer", Dcustomer.MySqlKoneksi)
         AcCustomer.RefreshColumns()
-        ' Matching on idcustomer means the code box holds the customer id, which tampilDiskon and
-        ' the update rely on.
+        ' Matching on idcustomer means the code box holds the customer id, which tampilDiskon
+        ' relies on.
         AcCustomer.Columns(0).MatchingColumn = True
         AcCustomer.SetAutoComplete(KodeCustomer, Tools.AutoCompleteModes.AutoSuggest)
         ' Text already in the code box at load shows that customer's discounts straight away.
@@ -31,17 +32,18 @@ Public Class CustomerDiskonFrm
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         ' Columns are read by position, matching the select order in tampilDiskon: 0 is kodebrg, 2
         ' is diskon.
-        Dim kodebrg As String = DataGridView1(0, e.RowIndex).Value
-        Dim diskon As String = DataGridView1(2, e.RowIndex).Value
+        Dim kodebrg As String = Convert.ToString(DataGridView1(0, e.RowIndex).Value)
+        Dim diskon As String = Convert.ToString(DataGridView1(2, e.RowIndex).Value)
         ' This only updates existing customer_diskon rows and inserts none.
         MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(Dcustomer.MySqlKoneksi,
                                                             "Update customer_diskon SET diskon=@diskon where kodebrg=@kodebrg and idcustomer=@idcustomer",
                                                             New MySql.Data.MySqlClient.MySqlParameter("@diskon", diskon),
                                                             New MySql.Data.MySqlClient.MySqlParameter("@kodebrg", kodebrg),
-                                                            New MySql.Data.MySqlClient.MySqlParameter("@idcustomer", KodeCustomer.Text))
+                                                            New MySql.Data.MySqlClient.MySqlParameter("@idcustomer", idCustomerTampil))
         MsgBox("ok" + kodebrg + diskon)
     End Sub
     Private Sub tampilDiskon(KodeCus As String)
+        idCustomerTampil = KodeCus
         Dim str As String = "SELECT
           customer_diskon.kodebrg as `Kode Barang`,
           masterbrg.namabrg as `Nama Barang`,
