@@ -65,6 +65,8 @@ Public Class CustomerFrm
             ' an existing id and leads to Update. Load and TambahBtn set this marker.
             If kodeCustomer.Text = "(Otomatis)" Then
                 .Insert()
+                Kosong()
+                kodeCustomer.Text = "(Otomatis)"
             Else
                 .Update(kodeCustomer.Text)
             End If
@@ -118,7 +120,7 @@ Public Class CustomerFrm
     Private Sub HapusBtn_Click(sender As Object, e As EventArgs) Handles HapusBtn.Click
         Dim DialogResult As DialogResult = MessageBox.Show("Hapus Data Customer", "Hapus Customer", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If DialogResult = Windows.Forms.DialogResult.Yes Then
-            If kodeCustomer.Text = "" Then
+            If kodeCustomer.Text = "" OrElse kodeCustomer.Text = "(Otomatis)" Then
                 MessageBox.Show("Pilih Customer Terlebih Dahulu", "Pilih Customer", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
@@ -236,11 +238,13 @@ Public Class CustomerFrm
         Dim idbarang As String
         Dim jumlahDiskon As String
         idbarang = DGDiskon(0, e.RowIndex).Value
-        ' Column 2 is always saved, whichever column was edited.
+        ' Columns 2, 3 and 4 are saved together, whichever column was edited.
         jumlahDiskon = DGDiskon(2, e.RowIndex).Value
         MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(DCustomer.MySqlKoneksi,
-                                                           "Update customer_diskon SET diskon=@diskon where kodebrg=@kodebrg and idcustomer=@idcustomer",
+                                                           "Update customer_diskon SET diskon=@diskon, SP000001=@sp1, SP000002=@sp2 where kodebrg=@kodebrg and idcustomer=@idcustomer",
                                                            New MySql.Data.MySqlClient.MySqlParameter("@diskon", jumlahDiskon),
+                                                           New MySql.Data.MySqlClient.MySqlParameter("@sp1", DGDiskon(3, e.RowIndex).Value),
+                                                           New MySql.Data.MySqlClient.MySqlParameter("@sp2", DGDiskon(4, e.RowIndex).Value),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@kodebrg", idbarang),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@idcustomer", kodeCustomer.Text))
     End Sub
@@ -253,7 +257,9 @@ Public Class CustomerFrm
         End With
         ' After the dialog closes, the form reloads from the selected grid row, which needs a
         ' current cell.
-        TampilCari(DGCustomer.Item(0, DGCustomer.CurrentCell.RowIndex).Value)
+        If DGCustomer.CurrentCell IsNot Nothing Then
+            TampilCari(DGCustomer.Item(0, DGCustomer.CurrentCell.RowIndex).Value)
+        End If
     End Sub
 
     Private Sub DGCustomer_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGCustomer.CellContentClick
