@@ -2,6 +2,7 @@ Imports MySql.Data.MySqlClient
 Public Class FakturPenjualanFrm
 	Dim DCon As New Mysql_class
 	Public ModeForm As Boolean = True
+	Private SimpanSilent As Boolean = False
 	Private Sub OrderForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
 	End Sub
@@ -116,6 +117,7 @@ Public Class FakturPenjualanFrm
 	''' </summary>
 	Private Sub SimpanFaktur(Optional silent As Boolean = False)
 		Dim NoOrderSup As String
+		SimpanSilent = silent
 		Try
 			' A supplier order must already exist for the customer order. Its number drives every
 			' detail row's supplier-order update.
@@ -138,6 +140,7 @@ Public Class FakturPenjualanFrm
             term=@term,idsupplier=@idsupplier,supplier=@supplier,total_beli=@total_beli;"
 		Using cn As New MySqlConnection(DCon.connection_string)
 			cn.Open()
+			Dim Trans As MySqlTransaction = cn.BeginTransaction()
 			Dim CMD1 As New MySqlCommand(CmdText, cn)
 			With CMD1
 				.Parameters.AddWithValue("no_faktur", NoFaktur.Text)
@@ -182,6 +185,7 @@ Public Class FakturPenjualanFrm
 			With CMD2
 				Dim I As Integer
 				Dim XZ As Integer = 0
+				Try
 				For I = 0 To DGOrder.Rows.Count - 1
 					' Each row carries its own order number and overwrites NoOrder.Text, so after
 					' the loop the field holds the last row's order. The header above was inserted
@@ -237,10 +241,10 @@ Public Class FakturPenjualanFrm
 					Dim sqlstring As String = "select sum(a.qtysisa) from  order_customer_dtl a  where a.no_order=@no_order group by no_order"
 					Dim cmd As New MySqlCommand(sqlstring, cn)
 					cmd.Parameters.AddWithValue("@no_order", Me.NoOrder.Text)
-					' The sum is converted to Integer, so a remaining total of 0.5 or less rounds
-					' to 0. An order with no detail rows yields Nothing, which also reads as 0.
-					' Either way both orders are then marked received.
-					Dim CekOrder As Integer = cmd.ExecuteScalar
+					' The sum is read as Decimal, so any fractional remainder keeps the order open.
+					' An order with no detail rows yields Nothing, which reads as 0, and both
+					' orders are then marked received.
+					Dim CekOrder As Decimal = cmd.ExecuteScalar
 					If CekOrder = 0 Then
 						'Jika Semua sudah ada diupdate STATUS ORDER pada ORDER
 						Dim str As String = "UPDATE order_customer set status_order='SUDAH TERIMA' where no_order=@no_order;
@@ -252,6 +256,13 @@ Public Class FakturPenjualanFrm
 					End If
 					cmd.Dispose()
 				Next
+					Trans.Commit()
+				Catch ex As Exception
+					Trans.Rollback()
+					If silent Then Throw New Exception(String.Format("Gagal menyimpan detail faktur {0}: {1}", NoFaktur.Text, ex.Message), ex)
+					MessageBox.Show("Gagal Menyimpan Detail Faktur: " & ex.Message, "Simpan Faktur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+					Return
+				End Try
 				PDR.Dispose()
 
 				'Posting Jurnal
@@ -333,6 +344,7 @@ Public Class FakturPenjualanFrm
 		' Only this second number is checked. Returning here leaves the purchase lines already
 		' written and skips the sales lines and both history records.
 		If NoJur = 0 Then
+			If SimpanSilent Then Throw New Exception("Gagal Membuat Jurnal")
 			MessageBox.Show("Gagal Membuat Jurnal", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			Return
 		End If
@@ -437,7 +449,7 @@ Public Class FakturPenjualanFrm
 			Return
 		End If
 		SimpanFaktur(False)
-		CetakBtn.Enabled = True
+		CetakBtn.Enabled = CariNoFaktur(NoFaktur.Text)
 	End Sub
 
 	Private Sub BaruBtn_Click(sender As Object, e As EventArgs) Handles BaruBtn.Click
@@ -544,8 +556,8 @@ Public Class FakturPenjualanFrm
 				Dim qty As Double = CDbl(DGOrder(e.ColumnIndex, e.RowIndex).Value)
 				Dim Harga As Decimal = DGOrder.Item("CHargaBrg", e.RowIndex).Value
 				Dim Isiperdos As Double = CDbl(DGOrder.Item("CIsiPerdos", e.RowIndex).Value)
-				' When the input exceeds the remaining quantity, the cell keeps the typed value,
-				' but the row amounts and totals stay as they were.
+				' When the input exceeds the remaining quantity, the cell is set back to the
+				' remaining quantity, and the amounts are recomputed for that value.
 				If Not (qty > DGOrder.Item("CQtySisa", e.RowIndex).Value) Then
 					Dim Subtotal As Decimal = qty * Harga * Isiperdos
 					DGOrder.Item("CJumlahCustomer", e.RowIndex).Value = HitungDiskonFl(DGOrder.Item("CDiskonCus", e.RowIndex).Value, Subtotal)
@@ -553,6 +565,7 @@ Public Class FakturPenjualanFrm
 					HitungTotal()
 				Else
 					MessageBox.Show("Qty Input Tidak Bisa Lebih Besar Dari Qty Sisa", "Cek Input", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+					DGOrder(e.ColumnIndex, e.RowIndex).Value = DGOrder.Item("CQtySisa", e.RowIndex).Value
 				End If
 			End If
 		Catch ex As Exception
@@ -789,6 +802,7 @@ Public Class FakturPenjualanFrm
 			Dim subtotal = If(IsDBNull(dr("subtotal")), 0D, CDec(dr("subtotal")))
 			Dim satuan = If(IsDBNull(dr("satuan")), "Dos", dr("satuan").ToString())
 			Dim isiPerdos = If(IsDBNull(dr("isiperdos")), 0R, CDbl(dr("isiperdos")))
+			Dim qtySisa = If(IsDBNull(dr("qtysisa")), qtyOrder, CDbl(dr("qtysisa")))
 
 			DGOrder(0, idx).Value = kodeBrg
 			DGOrder("Cnamabrg", idx).Value = dr("namabrg").ToString()
@@ -799,11 +813,11 @@ Public Class FakturPenjualanFrm
 			' CQtySisa has to be filled before CInputQty. The column 8 change handler compares the
 			' input against it, and an empty remainder counts as zero, which would raise the
 			' over-quantity message box even in this unattended path.
-			DGOrder("CQtySisa", idx).Value = qtyOrder
+			DGOrder("CQtySisa", idx).Value = qtySisa
 			DGOrder("CQtyTerima", idx).Value = qtyOrder
-			' The full ordered quantity is invoiced as delivered. qtysisa from order_customer_dtl
-			' is not read, so any delivery already recorded against this order is not subtracted.
-			DGOrder("CInputQty", idx).Value = qtyOrder
+			' The remaining quantity from order_customer_dtl is invoiced as delivered, so any
+			' delivery already recorded against this order is not billed again.
+			DGOrder("CInputQty", idx).Value = qtySisa
 			DGOrder("CSatuan", idx).Value = satuan
 			DGOrder("CIsiperdos", idx).Value = isiPerdos
 			DGOrder("CHargaSup", idx).Value = hargaSup
@@ -811,7 +825,7 @@ Public Class FakturPenjualanFrm
 
 			' Recomputed here because the change handler fired while the row's cells were only
 			' partly filled. This final value overwrites those earlier results.
-			Dim NilaiSubtotal As Decimal = qtyOrder * hargaBrg * isiPerdos
+			Dim NilaiSubtotal As Decimal = qtySisa * hargaBrg * isiPerdos
 			DGOrder("CJumlahCustomer", idx).Value = HitungDiskonFl(diskonCus, NilaiSubtotal)
 			DGOrder("CJumlahHargaSup", idx).Value = HitungDiskonFl(hargaSup.ToString(), NilaiSubtotal)
 			TotalJmlCus += CDec(DGOrder("CJumlahCustomer", idx).Value)
