@@ -31,11 +31,11 @@ Public Class FormInsertDiskonCustomer
     (SELECT MAX(cd.diskon) FROM customer_diskon cd WHERE cd.idcustomer = customer.idcustomer) AS diskon,
     (SELECT MAX(cd.SP000001) FROM customer_diskon cd WHERE cd.idcustomer = customer.idcustomer) AS SP000001,
     (SELECT MAX(cd.SP000002) FROM customer_diskon cd WHERE cd.idcustomer = customer.idcustomer) AS SP000002,
-    0 AS harga
+    IFNULL((SELECT MAX(cd.harga) FROM customer_diskon cd WHERE cd.idcustomer = customer.idcustomer AND cd.kodebrg = @kodebrg), 0) AS harga
 FROM customer
 ORDER BY customer.idcustomer;"
 
-                dt.Load(connection.ExecuteReader(query))
+                dt.Load(connection.ExecuteReader(query, New With {.kodebrg = KodeBrg}))
             Else
                 ' Picture customer input
                 query = "SELECT customer_diskon.idcustomer, customer.namatoko, customer_diskon.diskon,customer_diskon.SP000001,
@@ -93,7 +93,7 @@ ORDER BY customer.idcustomer;"
         ' Isi DataGridView terlebih dahulu, lalu lakukan operasi UPSERT
         Using connection As New MySqlConnection(mysqlCon.connection_string)
             ' Opening the form already writes every shown row, including filled-in values and
-            ' harga 0, for this product.
+            ' the stored harga (0 where none is stored), for this product.
             For Each r As DataGridViewRow In DataGridView1.Rows
                 ' Pastikan baris yang akan diproses bukan baris baru (AllowUserToAddRows = False)
                 If r.IsNewRow Then
