@@ -16,6 +16,7 @@ Public Class HapusPriceList
     End Sub
 
     Private Sub ButtonAdv1_Click(sender As Object, e As EventArgs) Handles ButtonAdv1.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         If MessageBox.Show("Hapus Data Tahun", "Konfirmasi", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
             ' The year is read from the first column of the selected row.
             Dim Mtahun As String = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
