@@ -22,6 +22,7 @@ Public Class ImporDbForm
 
     Private Sub SfButton1_Click(sender As Object, e As EventArgs) Handles SfButton1.Click
         Dim row As Integer
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         row = DataGridView1.CurrentCell.RowIndex
         Dim data As New order_customer_impor
         data.no_order = DataGridView1.Item(0, row).Value
