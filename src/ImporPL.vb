@@ -20,8 +20,7 @@ Public Class ImporPL
         Dim MKoneksi As New Mysql_class
 
 
-        ' Any failing statement is skipped and the loop carries on with the next row.
-        On Error Resume Next
+        ' A failing statement ends the import and the error goes back to the caller.
         Using excelEngine As New ExcelEngine
             Dim app As IApplication = excelEngine.Excel
 
@@ -42,8 +41,12 @@ Public Class ImporPL
 
             While 1 = 1
                 baris += 1
-                hargajual = WSheet(String.Format("F{0}", baris)).Value
                 namabarang = WSheet(String.Format("B{0}", baris)).Text
+                ' An empty column B ends the loop before anything is written.
+                If namabarang = "" Then
+                    Exit While
+                End If
+                hargajual = WSheet(String.Format("F{0}", baris)).Value
                 If MySqlHelper.ExecuteScalar(MKoneksi.MySqlKoneksi, String.Format("Select Count(*) From masterbrg_pricelist 
                                              Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(namabarang), MySqlHelper.EscapeString(periode))) = 0 Then
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
@@ -52,12 +55,6 @@ Public Class ImporPL
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Update masterbrg_pricelist SET hargajual={0} where 
                                             kodebrg='{1}' and tahun='{2}'", hargajual, MySqlHelper.EscapeString(namabarang),
                                                 MySqlHelper.EscapeString(periode)))
-                End If
-
-                ' This check comes after the write, so the first row with an empty column B is
-                ' still sent to the database before the loop ends.
-                If namabarang = "" Then
-                    Exit While
                 End If
             End While
         End Using
@@ -154,8 +151,7 @@ Public Class ImporPL
         OpenFileDialog1.Title = "Pilih File Excel"
         ' This replaces the designer filter, so only .xls files are offered.
         OpenFileDialog1.Filter = "Xls|*.xls"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName = "" Then
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK OrElse OpenFileDialog1.FileName = "" Then
         Else
             filPilih = OpenFileDialog1.FileName
             ' Every import opens TextBoxExt1.Text, so it keeps the full path.
@@ -168,10 +164,8 @@ Public Class ImporPL
                     ' DataBarang".
                     If Me.Text = "Impor PriceList" Then
                         Go()
-                        ' ImporData is an Async Sub, so Task.Run receives it as a plain action,
-                        ' and this await ends at ImporData's first Await, not when every row has
-                        ' been written.
-                        Await Task.Run(AddressOf ImporData)
+                        ' ImporData returns a Task, so this await ends when every row has been written.
+                        Await ImporData()
                         ' This holds the UI thread for 10 seconds before the marquee is stopped.
                         Threading.Thread.Sleep(10000)
                         NoGO()
@@ -193,7 +187,7 @@ Public Class ImporPL
 
     End Sub
 
-    Private Async Sub ImporData()
+    Private Async Function ImporData() As Task
         Dim MKoneksi As New Mysql_class
 
         Using excelEngine As New ExcelEngine
@@ -282,21 +276,22 @@ Public Class ImporPL
 
                     Dim cekUpdate As Integer = Await MySqlHelper.ExecuteNonQueryAsync(MKoneksi.MySqlKoneksi,
                             String.Format("Update masterbrg_pricelist SET hargajual={0}  where 
-                                            tahun='{1}' and kodebrg='{2}'", hargajual, MySqlHelper.EscapeString(myperiode),
+                                            tahun='{1}' and kodebrg='{2}'", hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture), MySqlHelper.EscapeString(myperiode),
                                                 MySqlHelper.EscapeString(kodebrg)))
                     If cekUpdate = 0 Then
                         Await MySqlHelper.ExecuteNonQueryAsync(MKoneksi.MySqlKoneksi,
                                             String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
                                             tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(myperiode),
-                                                        hargajual))
+                                                        hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture)))
                     End If
                 End While
                 mycolom += 1
+                myperiode = WSheet(String.Format("{0}1", Chr(mycolom))).Value
 
             End While
         End Using
 
         MKoneksi.Dispose()
-    End Sub
+    End Function
 
 End Class
