@@ -15,7 +15,7 @@ Public Class JurnalFrm
         ' Bounds are sent as text spanning whole days, so a range of a single date still covers
         ' that day's entries from midnight on.
         MyCmd.Parameters.AddWithValue("@awal", DtAwal.Value.ToString("yyyy-MM-dd") & " 00:00")
-        MyCmd.Parameters.AddWithValue("@akhir", DTAkhir.Value.ToString("yyyy-MM-dd") & " 23:59")
+        MyCmd.Parameters.AddWithValue("@akhir", DTAkhir.Value.ToString("yyyy-MM-dd") & " 23:59:59.999999")
         Dim MyDa As New MySqlDataAdapter(MyCmd)
         Dim Tbl As New DataTable
 
