@@ -118,9 +118,14 @@ Public Class KartuPiutangCustomer
 
             Tampil()
         Catch ex As Exception
-            ' On failure the filter falls back to all customers, but the grid is not reloaded, so
-            ' it keeps the previous rows.
+            ' On failure the filter falls back to all customers and the grid and totals are
+            ' cleared, so no previous rows remain on screen.
             idCustomer.Text = "SEMUA"
+            dgPiutang.DataSource = Nothing
+            TotalPenjualanTxt.DecimalValue = 0
+            TotalPenerimaanTxt.DecimalValue = 0
+            TotalSisaTxt.DecimalValue = 0
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
