@@ -175,7 +175,7 @@ Public Class MDI
             Ver_St.Text = Application.ProductName & Application.ProductVersion & "  Db:" & Database
             Me.Text = My.Application.NamaAplikasi
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
