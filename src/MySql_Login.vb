@@ -59,8 +59,8 @@ Public Class Mysql_class
                 End Try
             Else
                 _PeriodeAkun.periode = 0
-                _PeriodeAkun.tglAwal = CDate("")
-                _PeriodeAkun.tglAkhir = CDate("")
+                _PeriodeAkun.tglAwal = Date.MinValue
+                _PeriodeAkun.tglAkhir = Date.MinValue
                 _PeriodeAkun.tglperiode = ""
             End If
         Catch ex As Exception
@@ -102,7 +102,7 @@ Public Class Mysql_class
         End If
 
         ' Masukkan Sql
-        vSQL = String.Format("Select {0} From {1} {2} {3} {4}", [Field], [From], GroupBy, OrderBy, [Where])
+        vSQL = String.Format("Select {0} From {1} {2} {3} {4}", [Field], [From], [Where], GroupBy, OrderBy)
         Return vSQL
     End Function
     Public Function DeleteSQL(ByVal [From] As String, ByVal [Where] As String) As String
@@ -139,7 +139,8 @@ Public Class Mysql_class
         Baca = IO.File.ReadAllText(GlobalFunction.StartPath() & "\server.txt").Trim()
         GlobalFunction.Server = Baca
         varConString = String.Format("Server={0};Database={1};uid={2};pwd={3};
-                Port=3307;charset=utf8;convertzerodatetime=true;SslMode=none;Connection Lifetime=300", GlobalFunction.Server, GlobalFunction.Database, GlobalFunction.User, GlobalFunction.Password)
+                Port={4};charset=utf8;convertzerodatetime=true;SslMode=none;Connection Lifetime=300", GlobalFunction.Server, GlobalFunction.Database, GlobalFunction.User, GlobalFunction.Password, GlobalFunction.Port)
+        CloseKoneksi()
         Koneksi = New MySqlConnection(varConString)
     End Sub
     Public Sub UpdateLaba(TglAwal As Date, tglAkhir As Date, CPERIODE As String)
@@ -164,11 +165,7 @@ Public Class Mysql_class
                    "FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                    $"WHERE b.kategori = 'PENDAPATAN/BIAYA LAIN-LAIN' AND a.tanggal BETWEEN '{dateFrom}' AND '{dateTo}'), 0) AS laba"
         Dim laba As Decimal = 0
-        Try
-            laba = CDec(MySqlHelper.ExecuteScalar(MySqlKoneksi, sql))
-        Catch ex As Exception
-            laba = 0
-        End Try
+        laba = CDec(MySqlHelper.ExecuteScalar(MySqlKoneksi, sql))
         sql = "UPDATE ak_labadtl SET laba = @laba WHERE periode = @periode AND no_akun = '3-10-003';" &
               "INSERT INTO ak_labadtl (idlaba, no_akun, periode, laba) " &
               "SELECT @idlaba, '3-10-003', @periode, @laba " &
@@ -179,11 +176,7 @@ Public Class Mysql_class
             New MySqlParameter("periode", CPERIODE),
             New MySqlParameter("idlaba", idlaba)}
 
-        Try
-            MySqlHelper.ExecuteNonQuery(MySqlKoneksi, sql, parameter)
-        Catch ex As Exception
-
-        End Try
+        MySqlHelper.ExecuteNonQuery(MySqlKoneksi, sql, parameter)
     End Sub
 
     Sub CloseKoneksi()
@@ -293,7 +286,7 @@ Public Class MySql_Login
         drd = listData.ExecuteReader()
         drd.Read()
 
-        If drd.HasRows Then
+        If drd IsNot Nothing AndAlso drd.HasRows Then
             OperatorKetemu = True
         Else
             OperatorKetemu = False
@@ -312,6 +305,8 @@ Public Class MySql_Login
 
         If drd.HasRows Then
             OperatorKetemu = True
+        Else
+            OperatorKetemu = False
         End If
 
         drd.Close()
