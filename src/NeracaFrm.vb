@@ -147,7 +147,7 @@ Public Class NeracaFrm
 
         ' Both strings hold the same cumulative earnings query: revenue, less cost of goods and
         ' expenses, plus other income, up to @tgl.
-        Dim sqlLabaAwal As String = "SELECT COALESCE((SELECT SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
+        Dim sqlLabaAwal As String = "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'PENDAPATAN' AND a.tanggal <= @tgl), 0) " &
                             "- COALESCE((SELECT SUM(debit) - SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'HPP' AND a.tanggal <= @tgl), 0) " &
@@ -156,7 +156,7 @@ Public Class NeracaFrm
                             "+ COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'PENDAPATAN/BIAYA LAIN-LAIN' AND a.tanggal <= @tgl), 0) AS laba"
 
-        Dim sqlLabaAkhir As String = "SELECT COALESCE((SELECT SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
+        Dim sqlLabaAkhir As String = "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                                 "WHERE b.kategori = 'PENDAPATAN' AND a.tanggal <= @tgl), 0) " &
                                 "- COALESCE((SELECT SUM(debit) - SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                                 "WHERE b.kategori = 'HPP' AND a.tanggal <= @tgl), 0) " &
@@ -170,15 +170,19 @@ Public Class NeracaFrm
 
         Try
             ' This one is run up to the end of the selected month and the next up to the end of
-            ' the previous month. On any error the value falls back to 0.
+            ' the previous month. On any error a message is shown and the report is not built.
             labaAwal = MySqlHelper.ExecuteScalar(kon, sqlLabaAwal, New MySqlParameter("@tgl", tglAkhir))
         Catch ex As Exception
             labaAwal = 0
+            MessageBox.Show($"Gagal hitung laba: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         Try
             labaAkhir = MySqlHelper.ExecuteScalar(kon, sqlLabaAkhir, New MySqlParameter("@tgl", tglAwal))
         Catch ex As Exception
             labaAkhir = 0
+            MessageBox.Show($"Gagal hitung laba: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         ' With 150 earned through this month and 100 through last month, retained earnings are 100
         ' and current earnings 50.
