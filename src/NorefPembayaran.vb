@@ -100,7 +100,7 @@ Public Class NorefPembayaran
         Try
             tampilDetail(DGPembayaran(0, e.RowIndex).Value)
         Catch ex As Exception
-
+            DGDetail.DataSource = Nothing
         End Try
     End Sub
     Private Sub DGDetail_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DGDetail.CellFormatting
