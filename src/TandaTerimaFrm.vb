@@ -30,7 +30,7 @@ Public Class TandaTerimaFrm
     Private Sub Tampil()
         'Dsource
         Dim query As String = "select a.nofaktur,a.tanggalfaktur 'jatuhtempo',sisa from history_terima a where a.idcustomer=@idcustomer and 
-                sisa >0 and tanggalfaktur in(select max(tanggalfaktur) from history_terima group by tanggalfaktur) and tanggalfaktur 
+                sisa >0 and sisa = (select min(b.sisa) from history_terima b where b.nofaktur=a.nofaktur) and tanggalfaktur 
                 between @awal and @akhir"
         Dim ds As New DSOrder
         Dim cmd As New MySqlCommand(query, dcon.MySqlKoneksi)
