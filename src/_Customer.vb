@@ -20,7 +20,6 @@ Public Class _Customer
     ''' the SQL text. Dapper maps the columns onto the customer properties by name.
     ''' </summary>
     Public Function getCustomer(idcustomer As String) As customer
-        On Error Resume Next
         Dim Strsql As String = "select * from customer where idcustomer=@id"
         Using connc As New MySqlConnection(cr.ConString)
             Dim hsl As New customer
