@@ -326,9 +326,7 @@ Public Class order_customer_dtl_impor
     Private _bruto As Decimal
     Public Property bruto As Decimal
         Get
-            Dim bruto_2 As Decimal
-            bruto_2 = bruto_2
-            Return bruto_2
+            Return _bruto
         End Get
         Set(value As Decimal)
             _bruto = value
