@@ -3,10 +3,10 @@ Imports Serilog
 
 Public Class BackupRestoreFrm
     ''' <summary>
-    ''' Built once when the form is created, so later changes to Server, Database, User or Password
-    ''' do not reach this form. The port is fixed at 3307.
+    ''' Built once when the form is created, so later changes to Server, Database, User, Password or Port
+    ''' do not reach this form.
     ''' </summary>
-    Private varConString As String = String.Format("Server={0};Database={1};uid={2};pwd={3};Port=3307;charset=utf8;convertzerodatetime=true;SslMode=none", Server, Database, User, Password)
+    Private varConString As String = String.Format("Server={0};Database={1};uid={2};pwd={3};Port={4};charset=utf8;convertzerodatetime=true;SslMode=none", Server, Database, User, Password, Port)
     Private Sub BackupRestoreFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first row of backup is read. The box is disabled, so the folder changes only
         ' through the SetFolder button.

@@ -97,7 +97,7 @@ Public Class NorefPelunasan
         Try
             tampilDetail(DGPembayaran.Item(0, e.RowIndex).Value)
         Catch ex As Exception
-
+            DGDetail.DataSource = Nothing
         End Try
     End Sub
 

@@ -93,6 +93,9 @@ Public Class SupplierFrm
             If idSupplier.Text = "(Otomatis)" Then
                 Call InsertAkun()
                 .Insert()
+                Call Kosong()
+                Call SetAkun()
+                idSupplier.Text = "(Otomatis)"
             Else
                 .Update(idSupplier.Text)
                 Call UpdateAkun()
@@ -247,7 +250,7 @@ Public Class SupplierFrm
                             {Chr(13)} No Akun Dihapus MANUAL melalui Menu Akun di Bag. Akuntansi",
                            "Hapus Supplier", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
 
-            If idSupplier.Text = "" Then
+            If idSupplier.Text = "" OrElse idSupplier.Text = "(Otomatis)" Then
                 MessageBox.Show("Pilih Supplier Terlebih Dahulu",
                                 "Pilih Supplier", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
