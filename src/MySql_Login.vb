@@ -149,7 +149,7 @@ Public Class Mysql_class
 
         Dim sql As String = ""
 
-        sql &= "SELECT COALESCE((SELECT SUM(kredit) " &
+        sql &= "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) " &
                    "FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                    $"WHERE b.kategori = 'PENDAPATAN' AND a.tanggal BETWEEN '{dateFrom}' AND '{dateTo}'), 0) "
 

@@ -49,7 +49,7 @@ Public Class lapkeuangan
 
         Dim trgl As String = Tglawal.ToString("dd-MM-yyyy") & " s/d " & tglakhir.ToString("dd-MM-yyyy")
         Dim cs1 As String = $" tanggal between '{Tglawal.ToString("yyyy-MM-dd")}' and '{tglakhir.ToString("yyyy-MM-dd")}'"
-        Dim sql = $"select a.no_akun,akun,sum(kredit) as total from ak_bukujurnal a inner join
+        Dim sql = $"select a.no_akun,akun,sum(kredit)-sum(debit) as total from ak_bukujurnal a inner join
                                 ak_akun b on a.no_akun=b.no_akun where kategori='PENDAPATAN' and {cs1} GROUP BY no_akun;"
         Dim qpendapat = New MySql.Data.MySqlClient.MySqlCommand(sql, dcon.MySqlKoneksi)
         Dim lapjual = New MySql.Data.MySqlClient.MySqlDataAdapter(qpendapat)
