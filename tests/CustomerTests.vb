@@ -65,6 +65,7 @@ Public Class CustomerTests
             frm.jatuhTempo.IntegerValue = 45
             Using d As New Dialogs With {.Answer = "Yes"}
                 frm.SimpanBtn.PerformClick()
+                frm.SimpanBtn.PerformClick()
             End Using
             Assert.Equal("Toko Baru Jaya|0311|45", TestDb.Scalar("select concat(namatoko,'|',telp,'|',jatuhtempo) from customer where idcustomer='CS000003'"))
             Pick(frm, 2)

@@ -73,6 +73,7 @@ Public Class FakturTests
                 Assert.Equal(60000D, fj.TotalCustomer.DecimalValue)
                 fj.DGOrder("CInputQty", 0).Value = "9"
                 Assert.Contains("Cek Input", d.Seen)
+                Assert.Equal(5D, CDec(fj.DGOrder("CInputQty", 0).Value))
                 Assert.Equal(60000D, fj.TotalCustomer.DecimalValue)
                 fj.DGOrder("CInputQty", 0).Value = "4"
                 fj.DGOrder.CurrentCell = fj.DGOrder(0, 1)

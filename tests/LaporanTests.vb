@@ -1,7 +1,7 @@
 Public Class LaporanTests
     ''' <summary>
     ''' Opening capital 1,000,000 in cash (SALDOAWAL); last month a cash sale of 500; this month a
-    ''' sale of 1,000 on credit costing 800 owed to the supplier.
+    ''' sale of 1,000 on credit costing 800 owed to the supplier, and a return of 100 of it.
     ''' </summary>
     Public Sub New()
         TestDb.Reset()
@@ -17,6 +17,8 @@ Public Class LaporanTests
         TestDb.Exec(jurnal, 3, awal, "4-10-001", 0, 1000, "CS000001")
         TestDb.Exec(jurnal, 4, awal, "5-10-001", 800, 0, "SP000001")
         TestDb.Exec(jurnal, 4, awal, "2-10-001", 0, 800, "SP000001")
+        TestDb.Exec(jurnal, 5, awal, "4-10-001", 100, 0, "CS000001")
+        TestDb.Exec(jurnal, 5, awal, "1-30-001", 0, 100, "CS000001")
     End Sub
 
     Private Shared Function Rows(viewer As Microsoft.Reporting.WinForms.ReportViewer, dataSet As String) As String()
@@ -29,9 +31,9 @@ Public Class LaporanTests
         Using frm As New NeracaFrm
             frm.Show()
             frm.NeracaBtn.PerformClick()
-            Assert.Equal({"1-10-001=1000500", "1-30-001=1000"}, Rows(frm.ReportViewer1, "DataSet1"))
+            Assert.Equal({"1-10-001=1000500", "1-30-001=900"}, Rows(frm.ReportViewer1, "DataSet1"))
             Assert.Equal({"2-10-001=800"}, Rows(frm.ReportViewer1, "DataSet2"))
-            Assert.Equal({"3-10-001=1000000", "3-10-002=500", "3-10-003=200"}, Rows(frm.ReportViewer1, "DataSet3"))
+            Assert.Equal({"3-10-001=1000000", "3-10-002=500", "3-10-003=100"}, Rows(frm.ReportViewer1, "DataSet3"))
         End Using
     End Sub
 
@@ -39,10 +41,10 @@ Public Class LaporanTests
     Public Sub LabaRugiShowsTheMonthAndStoresTheProfit()
         Using frm As New lapkeuangan
             frm.Show()
-            Assert.Equal({"4-10-001=1000"}, Rows(frm.ReportViewer1, "DataSet2"))
+            Assert.Equal({"4-10-001=900"}, Rows(frm.ReportViewer1, "DataSet2"))
             Assert.Equal({"5-10-001=800"}, Rows(frm.ReportViewer1, "DataSet3"))
             ' Stored under the open period on the first showing; no periode-0 row.
-            Assert.Equal(Now.ToString("yyyyMM") & "=200.00", TestDb.Scalar("select group_concat(concat(periode,'=',laba)) from ak_labadtl where no_akun='3-10-003'"))
+            Assert.Equal(Now.ToString("yyyyMM") & "=100.00", TestDb.Scalar("select group_concat(concat(periode,'=',laba)) from ak_labadtl where no_akun='3-10-003'"))
         End Using
     End Sub
 
@@ -52,6 +54,7 @@ Public Class LaporanTests
         TestDb.Exec("insert into customer (idcustomer,namatoko,bank,rekbank,anbank) values ('CS000001','Toko Uji','BCA','123','Uji')")
         Dim terima = "insert into history_terima (idxhistory,nofaktur,idcustomer,namatoko,sisa,tanggalfaktur) values ('0',@p0,'CS000001','Toko Uji',@p1,@p2)"
         TestDb.Exec(terima, "SS202612-00001", 1000, Now.Date)
+        TestDb.Exec(terima, "SS202612-00001", 600, Now.Date)
         TestDb.Exec(terima, "SS202612-00002", 0, Now.Date)
         Using frm As New TandaTerimaFrm
             frm.Show()

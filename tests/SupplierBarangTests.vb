@@ -39,7 +39,8 @@ Public Class SupplierBarangTests
                 f.Supplier.Text = "Sumber Rejeki"
                 f.NamaAkun.Text = "Pendapatan Sumber Rejeki"
                 f.SimpanBtn.PerformClick()
-                Assert.Equal({"Supplier Diisi", "Konfirmasi", "Konfirmasi"}, d.Seen)
+                f.SimpanBtn.PerformClick()
+                Assert.Equal({"Supplier Diisi", "Konfirmasi", "Konfirmasi", "Supplier Diisi"}, d.Seen)
             End Using
             Assert.Equal("Sumber Rejeki", TestDb.Scalar("select supplier from supplier where idsupplier='SP000001'
                           and no_akun_pendapatan='4-10-001' and no_akun_hpp='5-10-001' and no_akun_persediaan='1-40-001'"))
@@ -157,6 +158,7 @@ Public Class SupplierBarangTests
     Public Sub DataBarangCustomerDiscountsSaved()
         TwoSuppliersWithItems()
         TestDb.Exec("insert into customer (idcustomer,namatoko) values ('CS000001','Toko Alam'),('CS000002','Toko Bumi')")
+        TestDb.Exec("insert into customer_diskon (idcustomer,kodebrg,diskon,harga) values ('CS000001','BR2','',2500)")
         Dim f As New DataBarangForm
         Try
             f.Show()
@@ -171,7 +173,7 @@ Public Class SupplierBarangTests
                 Assert.Equal({"Info"}, d.Seen)
             End Using
             Assert.True(di.IsDisposed)
-            Assert.Equal("CS000001:|CS000002:7.5", TestDb.Scalar("select group_concat(idcustomer,':',diskon order by idcustomer separator '|') from customer_diskon where kodebrg='BR2'"))
+            Assert.Equal("CS000001::2500.00|CS000002:7.5:0.00", TestDb.Scalar("select group_concat(idcustomer,':',diskon,':',harga order by idcustomer separator '|') from customer_diskon where kodebrg='BR2'"))
         Finally
             f.Dispose()
         End Try
