@@ -30,7 +30,6 @@ Public Class FakturPenjualanFrm
 		Dim DCmd As New MySqlCommand(Dstring, DCon.MySqlKoneksi)
 		Dim DAdapter As New MySqlDataAdapter(DCmd)
 		DAdapter.Fill(Dtabel)
-		Dim V As New DataView(Dtabel)
 	End Sub
 
 	''' <summary>
@@ -314,16 +313,15 @@ Public Class FakturPenjualanFrm
 		Dim Iquery = String.Format("insert into ak_bukujurnal SET no=@no,tanggal=@tanggal,noreferensi=@noreferensi,keterangan=@keterangan,
              no_akun=@no_akun,debit=@debitX,kredit=@kreditX,periode={0},cors=@cors", PD)
 
-		Dim Hpp As Decimal = TotalCustomer.DecimalValue
 		Dim NoJur = globalMod.NoJurnal
-		Dim ONP As Decimal = TotalHargaSup.DecimalValue
-		Dim NonP As Decimal = TotalCustomer.DecimalValue
+		Dim totalBeliSup As Decimal = TotalHargaSup.DecimalValue
+		Dim totalJualCus As Decimal = TotalCustomer.DecimalValue
 		Dim XSQLParam As MySqlParameter() = {New MySqlParameter("no", NoJur),
 								New MySqlParameter("tanggal", TglOrder.Value),
 								New MySqlParameter("noreferensi", no_suratjalan.Text),
 								New MySqlParameter("keterangan", "Pembelian dari " & SupplCombo.Text),
 								New MySqlParameter("no_akun", akunpersediaan),
-								New MySqlParameter("debitX", ONP),
+								New MySqlParameter("debitX", totalBeliSup),
 								New MySqlParameter("kreditX", 0.00),
 								New MySqlParameter("cors", IdSupLbl.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam)
@@ -334,7 +332,7 @@ Public Class FakturPenjualanFrm
 									New MySqlParameter("keterangan", "Pembelian dari " & SupplCombo.Text),
 									New MySqlParameter("no_akun", "2-10-001"),
 									New MySqlParameter("debitX", 0.00),
-									New MySqlParameter("kreditX", ONP),
+									New MySqlParameter("kreditX", totalBeliSup),
 									New MySqlParameter("cors", IdSupLbl.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam2)
 
@@ -353,7 +351,7 @@ Public Class FakturPenjualanFrm
 											 New MySqlParameter("noreferensi", no_suratjalan.Text),
 											 New MySqlParameter("keterangan", "Pembelian dari " & SupplCombo.Text),
 											 New MySqlParameter("no_akun", akunhpp),
-											 New MySqlParameter("debitX", ONP),
+											 New MySqlParameter("debitX", totalBeliSup),
 											 New MySqlParameter("kreditX", 0.00),
 											 New MySqlParameter("cors", IdSupLbl.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam3)
@@ -364,7 +362,7 @@ Public Class FakturPenjualanFrm
 											 New MySqlParameter("keterangan", "Penjualan Ke " & namaToko.Text),
 											 New MySqlParameter("no_akun", akunpersediaan),
 											 New MySqlParameter("debitX", 0.00),
-											 New MySqlParameter("kreditX", ONP),
+											 New MySqlParameter("kreditX", totalBeliSup),
 											 New MySqlParameter("cors", idcustomer.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam4)
 
@@ -373,7 +371,7 @@ Public Class FakturPenjualanFrm
 										 New MySqlParameter("noreferensi", NoFaktur.Text),
 										 New MySqlParameter("keterangan", "Penjualan Ke " & namaToko.Text),
 										 New MySqlParameter("no_akun", "1-30-001"),
-										 New MySqlParameter("debitX", NonP),
+										 New MySqlParameter("debitX", totalJualCus),
 										 New MySqlParameter("kreditX", 0.00),
 										 New MySqlParameter("cors", idcustomer.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam5)
@@ -384,7 +382,7 @@ Public Class FakturPenjualanFrm
 									  New MySqlParameter("keterangan", "Penjualan Ke " & namaToko.Text),
 									  New MySqlParameter("no_akun", akunpendapatan),
 									  New MySqlParameter("debitX", 0.00),
-									  New MySqlParameter("kreditX", NonP),
+									  New MySqlParameter("kreditX", totalJualCus),
 									  New MySqlParameter("cors", idcustomer.Text)}
 		MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, Iquery, XSQLParam6)
 
@@ -649,7 +647,7 @@ Public Class FakturPenjualanFrm
 	Friend Function AutoTerima() As String
 
 		Dim TL As String = "TP"
-		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX, TmpUrutanX As String
+		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX As String
 		OutPutKode = ""
 		tmp = (TL + Now.Date.ToString("yyyyMM"))
 		TmpUrutan = ""
@@ -658,12 +656,11 @@ Public Class FakturPenjualanFrm
 			OutPutKode = tmp + "-" + "00001"
 		Else
 			TmpNo = CStr(MySqlHelper.ExecuteScalar(DCon.MySqlKoneksi, InsCmd))
-			TmpUrutanX = TmpNo
 			UrutanX = Microsoft.VisualBasic.Left(TmpNo, 8)
 			' The maximum is taken over the whole table regardless of prefix. If its first eight
 			' characters differ from this month's prefix, the counter restarts at 00001.
 			If tmp = UrutanX Then
-				TmpUrutan = Microsoft.VisualBasic.Right("0000" & CStr(Convert.ToInt32(Microsoft.VisualBasic.Right(TmpUrutanX, 5)) + 1), 5)
+				TmpUrutan = Microsoft.VisualBasic.Right("0000" & CStr(Convert.ToInt32(Microsoft.VisualBasic.Right(TmpNo, 5)) + 1), 5)
 			Else
 				TmpUrutan = "00001"
 			End If
@@ -676,7 +673,7 @@ Public Class FakturPenjualanFrm
 	Friend Function AutoTerimaPL() As String
 
 		Dim TL As String = "PL"
-		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX, TmpUrutanX As String
+		Dim OutPutKode, tmp, TmpUrutan, TmpNo, UrutanX As String
 		OutPutKode = ""
 		tmp = (TL + Now.Date.ToString("yyyyMM"))
 		TmpUrutan = ""
@@ -685,11 +682,10 @@ Public Class FakturPenjualanFrm
 			OutPutKode = tmp + "-" + "00001"
 		Else
 			TmpNo = CStr(MySqlHelper.ExecuteScalar(DCon.MySqlKoneksi, InsCmd))
-			TmpUrutanX = TmpNo
 			UrutanX = Microsoft.VisualBasic.Left(TmpNo, 8)
 			' Same rule as AutoTerima, applied to history_bayar with the PL prefix.
 			If tmp = UrutanX Then
-				TmpUrutan = Microsoft.VisualBasic.Right("0000" & CStr(Convert.ToInt32(Microsoft.VisualBasic.Right(TmpUrutanX, 5)) + 1), 5)
+				TmpUrutan = Microsoft.VisualBasic.Right("0000" & CStr(Convert.ToInt32(Microsoft.VisualBasic.Right(TmpNo, 5)) + 1), 5)
 			Else
 				TmpUrutan = "00001"
 			End If
@@ -760,10 +756,10 @@ Public Class FakturPenjualanFrm
 		TglJatuhTempo.Value = tglOrderCus.AddDays(term)
 
 		' Load termSup dari supplier table
-		Dim existingNoOrderSup = MySqlHelper.ExecuteScalar(DCon.MySqlKoneksi,
+		Dim jatuhTempoSup = MySqlHelper.ExecuteScalar(DCon.MySqlKoneksi,
 			"Select jatuhtempo from supplier where idsupplier=@idsupplier", New MySqlParameter("@idsupplier", idSup))
-		If Not IsDBNull(existingNoOrderSup) AndAlso existingNoOrderSup IsNot Nothing Then
-			termSup.Text = existingNoOrderSup.ToString()
+		If Not IsDBNull(jatuhTempoSup) AndAlso jatuhTempoSup IsNot Nothing Then
+			termSup.Text = jatuhTempoSup.ToString()
 		End If
 
 		' Verify OrderSup exists
