@@ -103,7 +103,7 @@ Public Class EditFaktur
                 DCon.MySqlKoneksi.Open()
             End If
 
-            ' 1. Ambil no_ordersup dari order_sup berdasarkan no_order
+            ' Ambil no_ordersup dari order_sup berdasarkan no_order
             Dim noOrderSup As String = ""
             ' This lookup runs before the transaction starts, so a customer order without a
             ' supplier order leaves without changing anything.
@@ -307,12 +307,10 @@ Public Class EditFaktur
         End If
 
         ' ===== AMBIL DATA SUPPLIER =====
-        Dim noaakuninventory As String
-        Dim akunsupplier As String
+        Dim akunpersediaan As String
+        Dim akunpendapatan As String
         Dim akunhpp As String
 
-        ' no_akun_pendapatan feeds akunsupplier and no_akun_persediaan feeds noaakuninventory; the
-        ' variable names differ from the columns.
         Using ambilnoakun As New MySqlCommand("SELECT no_akun_pendapatan, no_akun_persediaan, no_akun_hpp FROM supplier WHERE idsupplier = @idsupplier",
                 DCon.MySqlKoneksi, transaction)
             ambilnoakun.Parameters.AddWithValue("@idsupplier", Fidsupplier)
@@ -323,15 +321,15 @@ Public Class EditFaktur
                     Throw New Exception("Supplier dengan ID '" & Fidsupplier & "' tidak ditemukan")
                 End If
 
-                noaakuninventory = reader("no_akun_persediaan").ToString()
-                akunsupplier = reader("no_akun_pendapatan").ToString()
+                akunpersediaan = reader("no_akun_persediaan").ToString()
+                akunpendapatan = reader("no_akun_pendapatan").ToString()
                 akunhpp = reader("no_akun_hpp").ToString()
 
             End Using
         End Using
 
         ' ===== VALIDASI DATA AKUN =====
-        If String.IsNullOrEmpty(noaakuninventory) OrElse String.IsNullOrEmpty(akunsupplier) Then
+        If String.IsNullOrEmpty(akunpersediaan) OrElse String.IsNullOrEmpty(akunpendapatan) Then
             Throw New Exception("Data akun supplier tidak lengkap (no_akun_persediaan atau no_akun_pendapatan kosong)")
         End If
 
@@ -383,7 +381,7 @@ Public Class EditFaktur
         ' inventory account is debited with the purchase total.
         CMD.Parameters("@no").Value = NomorJurnal
         CMD.Parameters("@keterangan").Value = "Pembelian dari " & SupplCombo.Text
-        CMD.Parameters("@no_akun").Value = noaakuninventory
+        CMD.Parameters("@no_akun").Value = akunpersediaan
         CMD.Parameters("@debit").Value = debit_persediaan
         CMD.Parameters("@kredit").Value = 0.0
         CMD.Parameters("@cors").Value = IdSupLbl.Text
@@ -412,7 +410,7 @@ Public Class EditFaktur
 
         ' With sales of 100,000 and a purchase of 80,000, inventory is credited 80,000 and
         ' 1-30-001 is debited 100,000.
-        CMD.Parameters("@no_akun").Value = noaakuninventory
+        CMD.Parameters("@no_akun").Value = akunpersediaan
         CMD.Parameters("@debit").Value = 0.0
         CMD.Parameters("@kredit").Value = debit_persediaan
         CMD.ExecuteNonQuery()
@@ -436,7 +434,7 @@ Public Class EditFaktur
 
 
         ' The account read from no_akun_pendapatan is credited with the sales total.
-        CMD.Parameters("@no_akun").Value = akunsupplier
+        CMD.Parameters("@no_akun").Value = akunpendapatan
         CMD.Parameters("@debit").Value = 0.0
         CMD.Parameters("@kredit").Value = kredit_pendapatan
         CMD.Parameters("@cors").Value = idcustomer.Text
