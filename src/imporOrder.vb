@@ -88,8 +88,7 @@ Public Class imporOrder
         Dim sql As String
         sql = "Select diskon from customer_diskon where idcustomer=@id and kodebrg=@kode"
         ' Returns Nothing when the customer has no discount row for this item.
-        Dim diskon As String = con.ExecuteScalar(Of String)(sql, New With {.id = idCustomer, .kode = kodeBarang}, transaction:=trans)
-        Return diskon
+        Return con.ExecuteScalar(Of String)(sql, New With {.id = idCustomer, .kode = kodeBarang}, transaction:=trans)
     End Function
     Public Function HitungHargaStDiskon(ByVal Diskon As String, Optional hargab As Decimal = 0) As Decimal
         Dim stlhDiskon As Decimal
@@ -117,7 +116,7 @@ Public Class imporOrder
     End Function
     Private Function NoFakturExport(ByVal con As MySqlConnection, ByVal trans As MySqlTransaction, tglOrder As Date) As String
         Dim KodeTrans As String
-        Dim SLMax, nomax As String
+        Dim SLMax As String
         ' The left(no_faktur,8) filter only matches when this prefix plus yyyyMM is eight
         ' characters long, so the prefix must be two characters.
         KodeTrans = GlobalFunction._KodeTransaksi + tglOrder.ToString("yyyyMM")
@@ -142,7 +141,7 @@ Public Class imporOrder
     ''' </summary>
     Private Function NoSuratJalanExport(ByVal con As MySqlConnection, ByVal trans As MySqlTransaction, tglOrder As Date) As String
         Dim KodeTrans As String
-        Dim SLMax, nomax As String
+        Dim SLMax As String
         KodeTrans = "SJ" + tglOrder.ToString("yyyyMM")
         SLMax = "Select max(no_suratjalan) from faktur_jual where left(no_suratjalan,8)=@kode"
         Dim NomaxX As String = con.ExecuteScalar(Of String)(SLMax, New With {.kode = KodeTrans}, transaction:=trans)
@@ -271,7 +270,7 @@ Public Class imporOrder
                         Dim tgl_order As Date
                         Dim tglText As String
                         Dim sup, cus, pricelist As String
-                        Dim jk As String
+                        Dim kodeBarang As String
                         Dim namatoko As String
                         Dim nopo As String
                         Dim noDokumen As String
@@ -293,7 +292,7 @@ Public Class imporOrder
                         no_order = GetNoOrder(con, trans, tgl_order)
                         Dim listdetail As New List(Of tb_order_detail)
 
-                        Dim dtlcus As tb_order
+                        Dim orderCus As tb_order
                         Dim totalBeliCus As New Decimal
                         totalBeliCus = 0
                         While i <= maxRow
@@ -304,7 +303,7 @@ Public Class imporOrder
                             If (nopo <> nomorPO) Then
                                 Exit While
                             End If
-                            jk = xlssheet($"G{i}").DisplayText
+                            kodeBarang = xlssheet($"G{i}").DisplayText
                             Dim qty As Double
                             Double.TryParse(xlssheet($"I{i}").DisplayText, qty)
 
@@ -312,17 +311,17 @@ Public Class imporOrder
                             ' unparseable, are skipped but still count as part of this PO. This
                             ' also guarantees qty > 0 for the divisions below and for
                             ' @subtotal/@qtyorder in sqldtl.
-                            If String.IsNullOrEmpty(jk) OrElse qty <= 0 Then
+                            If String.IsNullOrEmpty(kodeBarang) OrElse qty <= 0 Then
                                 i += 1
                                 Continue While
                             End If
 
                             ' isikemasan is the number of pieces per dos. Assigning the Double to
                             ' an Integer rounds it.
-                            Dim isiperdos As Integer = con.ExecuteScalar(Of Double)("Select isikemasan from masterbrg where kodebrg=@kode", New With {.kode = jk}, transaction:=trans)
-                            Dim hargapricelist As Decimal = con.ExecuteScalar(Of Decimal)("Select hargajual FROM masterbrg_pricelist WHERE kodebrg=@kode And tahun=@thn", New With {.kode = jk, .thn = pricelist}, transaction:=trans)
-                            Dim stdiskon As String = GetDiskonCustomer(con, trans, cus, jk)
-                            Dim hrgstlhdiskon As Decimal = HitungHargaStDiskon(stdiskon, hargapricelist)
+                            Dim isiperdos As Integer = con.ExecuteScalar(Of Double)("Select isikemasan from masterbrg where kodebrg=@kode", New With {.kode = kodeBarang}, transaction:=trans)
+                            Dim hargapricelist As Decimal = con.ExecuteScalar(Of Decimal)("Select hargajual FROM masterbrg_pricelist WHERE kodebrg=@kode And tahun=@thn", New With {.kode = kodeBarang, .thn = pricelist}, transaction:=trans)
+                            Dim diskonCus As String = GetDiskonCustomer(con, trans, cus, kodeBarang)
+                            Dim hrgstlhdiskon As Decimal = HitungHargaStDiskon(diskonCus, hargapricelist)
                             Dim subtotal As Decimal = Convert.ToDouble(hargapricelist) * qty * isiperdos
                             Dim subtotalDiskon As Decimal = Convert.ToDouble(hrgstlhdiskon) * qty * isiperdos
                             ' Turns the discounted line total back into a price per dos. Example:
@@ -336,7 +335,7 @@ Public Class imporOrder
                                     .con = con,
                                     .trans = trans,
                                     .no_order = no_order,
-                                    .kodebrg = jk,
+                                    .kodebrg = kodeBarang,
                                     .qtyorder = qty,
                                     .qtykirim = 0,
                                     .isiperdos = isiperdos,
@@ -358,7 +357,7 @@ Public Class imporOrder
                             i += 1
                         End While
 
-                        dtlcus = New tb_order With {
+                        orderCus = New tb_order With {
                                 .Con = con,
                                 .trans = trans,
                                 .no_order = no_order,
@@ -368,21 +367,21 @@ Public Class imporOrder
                                 .pricelist = pricelist,
                                 .total_order = totalBeliCus
                             }
-                        ExecuteSqlWithLogging(con, trans, sqlOrder, dtlcus, "INSERT order_customer", dtlcus.no_order)
+                        ExecuteSqlWithLogging(con, trans, sqlOrder, orderCus, "INSERT order_customer", orderCus.no_order)
                         ' Given a list, Dapper runs the insert once for each element.
-                        ExecuteSqlWithLogging(con, trans, sqldtl, listdetail, "INSERT order_customer_dtl", dtlcus.no_order)
+                        ExecuteSqlWithLogging(con, trans, sqldtl, listdetail, "INSERT order_customer_dtl", orderCus.no_order)
 
                         ' Langsung proses Ordersup dan faktur untuk order ini
                         Dim noOrderSup As String
 
                         ' Must run before SimpanFaktur. SimpanFaktur reads order_sup by no_order,
                         ' and Posting uses tb_Order_sup, which Ordersup assigns.
-                        noOrderSup = Ordersup(con, trans, dtlcus, listdetail)
+                        noOrderSup = Ordersup(con, trans, orderCus, listdetail)
                         hasil.Add(no_order)
                         ' Continues at the first row after this PO's group.
                         r = i
                         Dim faktur = New FakturPenjualanFrm
-                        SimpanFaktur(con, trans, dtlcus, listdetail, noDokumen, noOrderSup)
+                        SimpanFaktur(con, trans, orderCus, listdetail, noDokumen, noOrderSup)
                     End While
 
                     If progressBar Is Nothing Then
@@ -412,7 +411,6 @@ Public Class imporOrder
         Dim kode As String
         kode = GlobalFunction._KodeTransaksi + Tanggal.ToString("yyyyMM")
         SLMax = "Select max(no_faktur) from faktur_jual where left(no_faktur,8)=@kode"
-        Dim nomax As String = ""
         ' max() over no matching rows returns NULL, which starts the month at 00001.
         If IsDBNull(MySqlHelper.ExecuteScalar(con, SLMax, New MySqlParameter("@kode", kode))) Then
             NoFaktur = kode + "-" + "00001"
@@ -465,15 +463,12 @@ Public Class imporOrder
 
         Dim BarangClass As New BarangClass
 
-        Dim listTerimases As New List(Of tb_order_detail)
-
         ' Each line runs three statements as one command: the invoice detail insert, the customer
         ' order line update and the supplier order line update. qtyterima is set to the full
         ' qtyorder, so each line is treated as fully delivered.
         Dim cmd As New MySqlCommand(sqlFaktur_jual_dtl & sqlUpdateOrderSup, con)
         With cmd
             Dim i As Integer
-            Dim parSum As Integer = 0
             For i = 0 To tbOrderDtl.Count - 1
                 .Parameters.Clear()
                 Dim qtyOrderSup As Decimal = con.ExecuteScalar(Of Decimal)("select jumlah from order_sup_dtl " &
@@ -536,21 +531,20 @@ Public Class imporOrder
         Dim adapter As New MySqlDataAdapter(cmdAkun)
         Dim dt As New DataTable
         adapter.Fill(dt)
-        ' The variable no_akun_hutang holds the supplier's no_akun_persediaan. That account is
-        ' debited on the purchase entry and credited on the sale entry.
-        Dim no_akun_hutang As String = dt(0)("no_akun_persediaan")
+        ' The supplier's persediaan account is debited on the purchase entry and credited on the
+        ' sale entry.
+        Dim akunPersediaan As String = dt(0)("no_akun_persediaan")
         Dim no_akun_pendapatan As String = dt(0)("no_akun_pendapatan")
         Dim no_akun_hpp As String = dt(0)("no_akun_hpp")
         Dim period As Integer = 0
         Dim sqlJurnal As String = String.Format("insert into ak_bukujurnal SET no=@no,tanggal=@tanggal,noreferensi=@noreferensi,keterangan=@keterangan,
              no_akun=@no_akun,debit=@debitX,kredit=@kreditX,periode={0},cors=@cors", period)
-        Dim SubTotal As Decimal = tbOrderCus.total_order
         Dim myNo = globalMod.NoJurnal()
-        Dim totalDisplay As Decimal = tbOrderSup.total
+        Dim totalBeliSup As Decimal = tbOrderSup.total
         Dim totalBayar As Decimal = tbOrderCus.total_order
         Dim bukujurnal As Object = New With {.no = myNo, .tanggal = tbOrderCus.tgl_order, .noreferensi = surat_jalan,
                                    .keterangan = "Pembelian dari " & tbOrderSup.supplier,
-                                   .no_akun = no_akun_hutang, .debitX = totalDisplay, .kreditX = 0.0, .cors = tbOrderSup.idsupplier
+                                   .no_akun = akunPersediaan, .debitX = totalBeliSup, .kreditX = 0.0, .cors = tbOrderSup.idsupplier
                                   }
         ' First journal number: debit the persediaan account and credit 2-10-001, both for the
         ' supplier order total. The pair balances.
@@ -558,7 +552,7 @@ Public Class imporOrder
 
         bukujurnal = New With {.no = myNo, .tanggal = tbOrderCus.tgl_order, .noreferensi = surat_jalan,
                                    .keterangan = "Pembelian dari " & tbOrderSup.supplier,
-                                   .no_akun = "2-10-001", .debitX = 0.0, .kreditX = totalDisplay, .cors = tbOrderSup.idsupplier
+                                   .no_akun = "2-10-001", .debitX = 0.0, .kreditX = totalBeliSup, .cors = tbOrderSup.idsupplier
                                   }
         con.Execute(sqlJurnal, bukujurnal, transaction:=trans)
         ' Second journal number: debit hpp and credit persediaan for the supplier total, then
@@ -572,14 +566,14 @@ Public Class imporOrder
         Else
             bukujurnal = New With {.no = myNo, .tanggal = tbOrderCus.tgl_order, .noreferensi = surat_jalan,
                                    .keterangan = "Pembelian dari " & tbOrderSup.supplier,
-                                   .no_akun = no_akun_hpp, .debitX = totalDisplay, .kreditX = 0.0, .cors = tbOrderSup.idsupplier
+                                   .no_akun = no_akun_hpp, .debitX = totalBeliSup, .kreditX = 0.0, .cors = tbOrderSup.idsupplier
                                   }
             con.Execute(sqlJurnal, bukujurnal, transaction:=trans)
 
 
             bukujurnal = New With {.no = myNo, .tanggal = tbOrderCus.tgl_order, .noreferensi = NoFaktur,
                        .keterangan = "Penjualan Ke " & tbOrderCus.namatoko,
-                       .no_akun = no_akun_hutang, .debitX = 0.0, .kreditX = totalDisplay, .cors = tbOrderCus.idcustomer
+                       .no_akun = akunPersediaan, .debitX = 0.0, .kreditX = totalBeliSup, .cors = tbOrderCus.idcustomer
                       }
             con.Execute(sqlJurnal, bukujurnal, transaction:=trans)
 
@@ -603,7 +597,7 @@ Public Class imporOrder
             jatuhtempo = tbOrderCus.tgl_order.AddDays(Convert.ToInt32(tbOrderCus.term))
             ' The payable is keyed by the delivery note number from column K, not by the invoice
             ' number.
-            SimpanHutang(con, trans, surat_jalan, tbOrderCus.tgl_order.ToString("yyyy-MM-dd"), 0, 0, 0, tbOrderCus.idsupplier, tbOrderCus.supplier, 0, 0, totalDisplay, jatuhtempo.ToString("yyyy-MM-dd"), tbOrderCus.tgl_order.ToString("yyyy-MM-dd"), totalDisplay)
+            SimpanHutang(con, trans, surat_jalan, tbOrderCus.tgl_order.ToString("yyyy-MM-dd"), 0, 0, 0, tbOrderCus.idsupplier, tbOrderCus.supplier, 0, 0, totalBeliSup, jatuhtempo.ToString("yyyy-MM-dd"), tbOrderCus.tgl_order.ToString("yyyy-MM-dd"), totalBeliSup)
         End If
     End Sub
 
