@@ -3,9 +3,6 @@ Imports Serilog
 
 Public Class NeracaFrm
 
-    Private dt_awal As Date
-    Private dt_akhir As Date
-
     Private Sub NeracaFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' SelectedIndex + 1 is later used as the month number, so the items must run in calendar
         ' order starting from the first month.
@@ -22,7 +19,6 @@ Public Class NeracaFrm
         Dim dt_tglawal, dt_tglAkhir As Date
         Dim tgl_awal, tgl_akhir, norekId, kat, kelompok As String
         Dim cmd As MySqlCommand
-        Dim dstms As DSOrder
         dt_tglawal = Global_Connect.PeriodeAkun.tglPalingAwal
         tgl_awal = Global_Connect.PeriodeAkun.tglPalingAwal.ToString("yyyy-MM-dd")
         ' New Date throws if the year is outside 1 to 9999, so the year box must hold a real year
@@ -44,7 +40,6 @@ Public Class NeracaFrm
         End With
         RunSaldoAwal(dt_tglawal.ToString("yyyy-MM-dd"), tgl_akhir)
 
-        dstms = New DSOrder
         ' The reader uses its own connection because MySQL Connector/NET allows only one open
         ' reader per connection, and the loop runs commands on Global_Connect.MySqlKoneksi.
         Using mysql As New Mysql_class
@@ -70,7 +65,7 @@ Public Class NeracaFrm
 
         Dim dao As New DSOrder
         Dim kon As MySqlConnection
-        Dim dt_tglawal, dt_tglAkhir, dt_akhirbulanini, dt_akhirBulanLalu As Date
+        Dim dt_tglAkhir, dt_akhirbulanini, dt_akhirBulanLalu As Date
         Dim strperiode As String
         Dim namaPeriode As String
         Dim sqlstr As String
@@ -80,7 +75,6 @@ Public Class NeracaFrm
         Dim dr As DataRow
         Dim n As Integer
         kon = Global_Connect.MySqlKoneksi
-        dt_tglawal = tgl_awal
         dt_tglAkhir = tgl_akhir
         ' For March this gives the last day of February (28 or 29), which marks where retained
         ' earnings stop.
@@ -145,9 +139,9 @@ Public Class NeracaFrm
         Dim tglAwal As String = dt_akhirBulanLalu.ToString("yyyy-MM-dd")
         Dim tglAkhir As String = dt_akhirbulanini.ToString("yyyy-MM-dd")
 
-        ' Both strings hold the same cumulative earnings query: revenue, less cost of goods and
-        ' expenses, plus other income, up to @tgl.
-        Dim sqlLabaAwal As String = "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
+        ' The cumulative earnings query: revenue, less cost of goods and expenses, plus other
+        ' income, up to @tgl.
+        Dim sqlLaba As String = "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'PENDAPATAN' AND a.tanggal <= @tgl), 0) " &
                             "- COALESCE((SELECT SUM(debit) - SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'HPP' AND a.tanggal <= @tgl), 0) " &
@@ -156,40 +150,28 @@ Public Class NeracaFrm
                             "+ COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
                             "WHERE b.kategori = 'PENDAPATAN/BIAYA LAIN-LAIN' AND a.tanggal <= @tgl), 0) AS laba"
 
-        Dim sqlLabaAkhir As String = "SELECT COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
-                                "WHERE b.kategori = 'PENDAPATAN' AND a.tanggal <= @tgl), 0) " &
-                                "- COALESCE((SELECT SUM(debit) - SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
-                                "WHERE b.kategori = 'HPP' AND a.tanggal <= @tgl), 0) " &
-                                "- COALESCE((SELECT SUM(debit) - SUM(kredit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
-                                "WHERE b.kategori = 'BIAYA' AND a.tanggal <= @tgl), 0) " &
-                                "+ COALESCE((SELECT SUM(kredit) - SUM(debit) FROM ak_bukujurnal a JOIN ak_akun b ON a.no_akun = b.no_akun " &
-                                "WHERE b.kategori = 'PENDAPATAN/BIAYA LAIN-LAIN' AND a.tanggal <= @tgl), 0) AS laba"
-
         Dim labaAwal As Decimal = 0
         Dim labaAkhir As Decimal = 0
 
         Try
             ' This one is run up to the end of the selected month and the next up to the end of
             ' the previous month. On any error a message is shown and the report is not built.
-            labaAwal = MySqlHelper.ExecuteScalar(kon, sqlLabaAwal, New MySqlParameter("@tgl", tglAkhir))
+            labaAkhir = MySqlHelper.ExecuteScalar(kon, sqlLaba, New MySqlParameter("@tgl", tglAkhir))
         Catch ex As Exception
-            labaAwal = 0
             MessageBox.Show($"Gagal hitung laba: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
         Try
-            labaAkhir = MySqlHelper.ExecuteScalar(kon, sqlLabaAkhir, New MySqlParameter("@tgl", tglAwal))
+            labaAwal = MySqlHelper.ExecuteScalar(kon, sqlLaba, New MySqlParameter("@tgl", tglAwal))
         Catch ex As Exception
-            labaAkhir = 0
             MessageBox.Show($"Gagal hitung laba: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
         ' With 150 earned through this month and 100 through last month, retained earnings are 100
         ' and current earnings 50.
-        Dim labaAltp As Decimal = labaAwal - labaAkhir
         Dim laba_ditahan, laba_berjalan As Decimal
-        laba_ditahan = labaAkhir
-        laba_berjalan = labaAltp
+        laba_ditahan = labaAwal
+        laba_berjalan = labaAkhir - labaAwal
         'UPDATE DETAIL LABA DITAHAN
         Try
             ' InvariantCulture keeps a dot as the decimal separator whatever the Windows locale.
