@@ -36,9 +36,6 @@ Public Class lapkeuangan
         Dim judulPeriode As String = $"Per {Tglawal.ToString("dd/MM/yyyy")} - {tglakhir.ToString("dd/MM/yyyy")}"
         Dim otr As New DSOrder
 
-        Dim totutama As Decimal = 0
-        Dim tpenj As Decimal = 0
-        Dim hpl As Decimal = 0
         'update laba rugi
 
         Dim periode As String = dcon.PeriodeAkun.periode
@@ -47,7 +44,6 @@ Public Class lapkeuangan
         'mencetak penjualan
         '**************************************************************************
 
-        Dim trgl As String = Tglawal.ToString("dd-MM-yyyy") & " s/d " & tglakhir.ToString("dd-MM-yyyy")
         Dim cs1 As String = $" tanggal between '{Tglawal.ToString("yyyy-MM-dd")}' and '{tglakhir.ToString("yyyy-MM-dd")}'"
         Dim sql = $"select a.no_akun,akun,sum(kredit)-sum(debit) as total from ak_bukujurnal a inner join
                                 ak_akun b on a.no_akun=b.no_akun where kategori='PENDAPATAN' and {cs1} GROUP BY no_akun;"
