@@ -29,10 +29,6 @@ Public Class HistoryBayarFrm
             if(a.lunas=1,a.terimatagihan-(a.selisih*-1),terimatagihan) as terimatagihan,selisih,
             Idcustomer,namatoko,idxhistory,nojurnal,lunas,akunbank,bank,totalorder,jatuhtempo From history_bayar a   
             where idxhistory =@idx"
-        Dim Kriteria As String = ""
-        Dim Kriteria2 As String = ""
-        Dim Kriteria3 As String = ""
-        Query = Query & Kriteria2
 
         Dim DCmd As New MySql.Data.MySqlClient.MySqlCommand(Query, DCon.MySqlKoneksi)
         DCmd.Parameters.AddWithValue("idx", NorefPelunasanTxt.Text)
@@ -132,7 +128,6 @@ Public Class HistoryBayarFrm
         ' Totals are recomputed first so that SelisihBayar matches the grid when the difference
         ' line is written.
         HitungTotal()
-        Dim NotaPenjualan As String = ""
         If DGTagih.RowCount = 0 Then
             Exit Sub
         End If
@@ -145,9 +140,6 @@ Public Class HistoryBayarFrm
         Dim Tanggal As Date = DTInput.Value
         Dim noSuratjalan As String = ""
         Dim Keterangan As String = ""
-        Dim nojurnalmain As Integer
-        nojurnalmain = nojurnal
-        Dim Keterangan3 As String = ""
         Dim selisihpelunasan As Decimal = 0
 
         Dim JatuhTempoLama As Date
@@ -162,8 +154,6 @@ Public Class HistoryBayarFrm
             "Konfirmasi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
-        Dim CAkun As New CariAkun
-        CAkun.MyCon = DCon.MySqlKoneksi
         Dim akunbanktag = AKunBankTxt.Text
         Dim idcustomer As String = DGTagih.Item("CIdCustomerBenar", 0).Value
         'Simpan Tabel History_bayar
@@ -179,7 +169,7 @@ Public Class HistoryBayarFrm
                                                            New MySql.Data.MySqlClient.MySqlParameter("@tanggalinput", Tanggal.ToString("yyyy-MM-dd")),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@idx", Norefbank),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@no_akun", AKunBankTxt.Text),
-                                                           New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnalmain),
+                                                           New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnal),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@noref", NorefPelunasanTxt.Text))
 
 
@@ -201,14 +191,14 @@ Public Class HistoryBayarFrm
         CmdLw.Parameters.AddWithValue("jumlah", jumlah)
         CmdLw.Parameters.AddWithValue("no_akun", akunbanktag)
         CmdLw.Parameters.AddWithValue("periode", Periode)
-        CmdLw.Parameters.AddWithValue("no", nojurnalmain)
+        CmdLw.Parameters.AddWithValue("no", nojurnal)
         CmdLw.Parameters.AddWithValue("cors", idcustomer)
         CmdLw.ExecuteNonQuery()
         CmdLw.Dispose()
         '--Hapus Bukujurnal Selisih=7-10-002------------->>
         MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, "Delete From ak_bukujurnal where 
         no=@no  and no_akun='7-10-002' and noreferensi=@noref",
-                                                           New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnalmain.ToString()),
+                                                           New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnal.ToString()),
                                                            New MySql.Data.MySqlClient.MySqlParameter("@noref", NorefPelunasanTxt.Text))
         ' The 7-10-002 line is always deleted first and reinserted only when the total difference
         ' is nonzero, so repeated saves leave at most one. A negative difference goes to kredit
@@ -233,7 +223,7 @@ Public Class HistoryBayarFrm
             CmdLw3.Parameters.AddWithValue("keterangan", "Selisih Pelunasan Hutang")
             CmdLw3.Parameters.AddWithValue("selisihd", selisihD)
             CmdLw3.Parameters.AddWithValue("selisihk", selisihk)
-            CmdLw3.Parameters.AddWithValue("no", nojurnalmain)
+            CmdLw3.Parameters.AddWithValue("no", nojurnal)
             CmdLw3.Parameters.AddWithValue("periode", Periode)
             CmdLw3.Parameters.AddWithValue("cors", idcustomer)
             CmdLw3.ExecuteNonQuery()
@@ -258,7 +248,7 @@ Public Class HistoryBayarFrm
                 MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, "Delete From ak_bukujurnal where 
                 noreferensi=@noref and no=@no and cors=@cors and no_akun='2-10-001'",
                                                                    New MySql.Data.MySqlClient.MySqlParameter("@noref", noSuratjalan),
-                                                                   New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnalmain),
+                                                                   New MySql.Data.MySqlClient.MySqlParameter("@no", nojurnal),
                                                                    New MySql.Data.MySqlClient.MySqlParameter("@cors", idcustomer))
                 '----Simpan BukuJurnal Faktur
                 Dim Selisihmain As Decimal = 0
@@ -305,7 +295,7 @@ Public Class HistoryBayarFrm
                 cmdlawan3.Parameters.AddWithValue("bayarlama", DGTagih.Item("CBayarTagihan", x).Value)
                 cmdlawan3.Parameters.AddWithValue("bayarbaru", perubahan3)
                 cmdlawan3.Parameters.AddWithValue("lunas", lunas)
-                cmdlawan3.Parameters.AddWithValue("no", nojurnalmain)
+                cmdlawan3.Parameters.AddWithValue("no", nojurnal)
                 cmdlawan3.Parameters.AddWithValue("periode", Periode)
                 cmdlawan3.Parameters.AddWithValue("cors", idcustomer)
                 cmdlawan3.ExecuteNonQuery()
@@ -323,7 +313,7 @@ Public Class HistoryBayarFrm
                 ' The journal amount perubahan2 is stored as terimatagihan, and the signed
                 ' difference is stored as selisih.
                 SimpanHutang(noSuratjalan, DTInput.Value.ToString("yyyy-MM-dd"), perubahan2, selisihdummy,
-                             lunas, idcustomer, namatoko, nojurnalmain, NorefPelunasanTxt.Text, selisihpelunasan,
+                             lunas, idcustomer, namatoko, nojurnal, NorefPelunasanTxt.Text, selisihpelunasan,
                              JatuhTempoLama.ToString("yyyy-MM-dd"), TanggalFaktur.ToString("yyyy-MM-dd"), TotalOrderLama)
             Else
                 MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(DCon.MySqlKoneksi, "Update history_bayar SET akunbank=@akunbank,
