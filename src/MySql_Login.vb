@@ -17,7 +17,6 @@ Public Class Mysql_class
     Public varConString As String
     Private Koneksi As MySqlConnection
     Private _PeriodeAkun As PeriodeAk
-    Private _connection_string As String
     Private _periodeLoaded As Boolean
 
     Public ReadOnly Property PeriodeAkun() As PeriodeAk
@@ -84,7 +83,6 @@ Public Class Mysql_class
 
     Public Sub New()
         varConString = String.Format("Server={0};Database={1};uid={2};pwd={3};Port={4};charset=utf8;convertzerodatetime=true;sslMode=none", GlobalFunction.Server, GlobalFunction.Database, GlobalFunction.User, GlobalFunction.Password, GlobalFunction.Port)
-        _connection_string = varConString
         _periodeLoaded = False
         Try
             OpenKoneksi()
@@ -94,16 +92,12 @@ Public Class Mysql_class
         End Try
     End Sub
     Public Function SelectSQL(ByVal [Field] As String, ByVal [From] As String, Optional ByVal GroupBy As String = "", Optional ByVal OrderBy As String = "", Optional ByVal Where As String = "") As String
-        Dim vSQL As String
-        If [Where] = "" Then
-            [Where] = [Where]
-        Else
+        If [Where] <> "" Then
             [Where] = String.Format("Where {0}", [Where])
         End If
 
         ' Masukkan Sql
-        vSQL = String.Format("Select {0} From {1} {2} {3} {4}", [Field], [From], [Where], GroupBy, OrderBy)
-        Return vSQL
+        Return String.Format("Select {0} From {1} {2} {3} {4}", [Field], [From], [Where], GroupBy, OrderBy)
     End Function
     Public Function DeleteSQL(ByVal [From] As String, ByVal [Where] As String) As String
         Return String.Format("Delete From {0} Where {1}", [From], [Where])
