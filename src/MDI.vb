@@ -320,7 +320,6 @@ Public Class MDI
             sqlcommand.Parameters.AddWithValue("@sandi", passwordInput)
             Dim hasil As Integer = CInt(sqlcommand.ExecuteScalar)
             If hasil > 0 Then
-                Dim jurnal As String = ("DELETE FROM ak_bukujurnal;")
                 Dim orderCus As String = ("delete from order_customer;")
                 Dim orderSup As String = (" delete from order_sup;")
                 Dim faktur As String = ("  delete from faktur_jual;")
