@@ -1,6 +1,5 @@
 Public Class CustomerFrm
     Dim DCustomer As CustomerClass
-    Dim tbCustomer As New DataTable
     '======================== Form Event ===============================>
     Private Sub CustomerFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The CustomerClass created in Load is released when the form closes.
@@ -274,13 +273,13 @@ Public Class CustomerFrm
             Exit Sub
         End If
 
-        Dim Simpan As New SaveFileDialog()
-        Simpan.Filter = "Excel Files|*.xlsx"
+        Dim dlgSimpan As New SaveFileDialog()
+        dlgSimpan.Filter = "Excel Files|*.xlsx"
         ' The suggested name is the customer code plus today's date as yyyyMMdd.
-        Simpan.FileName = "DiskonCustomer_" & kodeCustomer.Text & "_" & DateTime.Now.ToString("yyyyMMdd") & ".xlsx"
-        Simpan.Title = "Simpan File Excel"
+        dlgSimpan.FileName = "DiskonCustomer_" & kodeCustomer.Text & "_" & DateTime.Now.ToString("yyyyMMdd") & ".xlsx"
+        dlgSimpan.Title = "Simpan File Excel"
 
-        If Simpan.ShowDialog() = DialogResult.OK Then
+        If dlgSimpan.ShowDialog() = DialogResult.OK Then
             Me.Cursor = Cursors.WaitCursor
             Try
                 Using engine As New Syncfusion.XlsIO.ExcelEngine()
@@ -315,11 +314,11 @@ Public Class CustomerFrm
 
                     sheet.UsedRange.AutofitColumns()
 
-                    workbook.SaveAs(Simpan.FileName)
+                    workbook.SaveAs(dlgSimpan.FileName)
                     MessageBox.Show("Data berhasil diexport ke Excel.", "Sukses", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' UseShellExecute opens the saved file in the program Windows associates with
                     ' .xlsx.
-                    System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(Simpan.FileName) With {.UseShellExecute = True})
+                    System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(dlgSimpan.FileName) With {.UseShellExecute = True})
                 End Using
             Catch ex As Exception
                 MessageBox.Show("Gagal export ke Excel: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -8,10 +8,8 @@ Public Class SupplierFrm
 
     Private DSup As SupplierClass
     Private dBarang As BarangClass
-    Dim tbSupplier As DataTable = New DataTable
 
     Private Sub SupplierFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        tbSupplier.Dispose()
         Me.Dispose()
     End Sub
 
