@@ -101,26 +101,26 @@ Public Class CustomerClass
     End Property
 
     Private Function idOtomatis()
-        Dim otomatis As String = "CS"
+        Dim kodeawal As String = "CS"
         Dim q As MySqlCommand
 
         ' The codes are zero-padded to a fixed width after "CS", so the text MAX also returns the
         ' highest number. An empty table gives NULL, which leads to the first code, CS000001.
         Dim sqlIdOto As String = "select max(idcustomer) as Maks from customer"
         q = New MySqlCommand(sqlIdOto, MySqlKoneksi)
-        Dim otomasis As String
+        Dim kode As String
         If IsDBNull(q.ExecuteScalar) Then
-            otomasis = "CS" & "000001"
+            kode = "CS" & "000001"
         Else
-            otomasis = q.ExecuteScalar
+            kode = q.ExecuteScalar
             ' This takes the last six characters and adds one, then pads back to six digits. For
             ' example, CS000041 becomes 41 + 1 = 42, which becomes "0000042", is cut to "000042"
             ' and ends as CS000042. Only six digits are kept, so codes are distinct up to
             ' CS999999.
-            otomasis = otomatis & Microsoft.VisualBasic.Right("00000" & (CDbl(Microsoft.VisualBasic.Right(otomasis, 6)) + 1), 6)
+            kode = kodeawal & Microsoft.VisualBasic.Right("00000" & (CDbl(Microsoft.VisualBasic.Right(kode, 6)) + 1), 6)
         End If
         q.Dispose()
-        Return otomasis
+        Return kode
     End Function
 
     Public Sub Insert()

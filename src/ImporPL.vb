@@ -29,31 +29,28 @@ Public Class ImporPL
             Dim workbook As IWorkbook = app.Workbooks.OpenReadOnly(TextBoxExt1.Text)
 
             Dim WSheet As IWorksheet = workbook.Worksheets(0)
-            Dim namabarang As String = ""
+            Dim kodebrg As String = ""
             Dim periode As String
             Dim hargajual As Decimal
             Dim baris As Integer = 1
-            Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
             ' The year comes from G1, and each row's price is read from column F.
             periode = WSheet("G1").Value
 
             While 1 = 1
                 baris += 1
-                namabarang = WSheet(String.Format("B{0}", baris)).Text
+                kodebrg = WSheet(String.Format("B{0}", baris)).Text
                 ' An empty column B ends the loop before anything is written.
-                If namabarang = "" Then
+                If kodebrg = "" Then
                     Exit While
                 End If
                 hargajual = WSheet(String.Format("F{0}", baris)).Value
                 If MySqlHelper.ExecuteScalar(MKoneksi.MySqlKoneksi, String.Format("Select Count(*) From masterbrg_pricelist 
-                                             Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(namabarang), MySqlHelper.EscapeString(periode))) = 0 Then
+                                             Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode))) = 0 Then
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
-                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(namabarang), MySqlHelper.EscapeString(periode), hargajual))
+                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode), hargajual))
                 Else
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Update masterbrg_pricelist SET hargajual={0} where 
-                                            kodebrg='{1}' and tahun='{2}'", hargajual, MySqlHelper.EscapeString(namabarang),
+                                            kodebrg='{1}' and tahun='{2}'", hargajual, MySqlHelper.EscapeString(kodebrg),
                                                 MySqlHelper.EscapeString(periode)))
                 End If
             End While
@@ -81,8 +78,6 @@ Public Class ImporPL
             Dim idSupp As String
             Dim baris As Integer = 1
             Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
             idSupp = idSupplier.Text
             'Proses ini dengan menambahkan Id Supplier dengan yang sudah dipiilih oleh user
             While 1 = 1
@@ -179,8 +174,7 @@ Public Class ImporPL
                 End If
             Catch ex As Exception
                 Cursor = Cursors.Default
-                Dim errexcel As Exception = ex
-                MessageBox.Show("Impor Error " & errexcel.Message, "Data Selesai", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Impor Error " & ex.Message, "Data Selesai", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
         End If
 
@@ -206,10 +200,6 @@ Public Class ImporPL
             Dim harga_beli As Decimal
             Dim CabIDrecord As String
             Dim baris As Integer = 1
-            Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
-
             'Proses Masukan Data Barang ke tabel barang
             kodebrg = WSheet(String.Format("B{0}", baris)).Value
             While kodebrg <> ""
@@ -251,7 +241,6 @@ Public Class ImporPL
             Dim mycolom As Integer = 71
             Dim myperiode As String
             Dim hargajual As Decimal
-            baris = 1
             Dim barispl As Integer = 1
             ' Row 1 of each price column holds the year, and the walk across columns ends at the
             ' first empty year header.
