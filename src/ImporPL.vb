@@ -47,10 +47,10 @@ Public Class ImporPL
                 If MySqlHelper.ExecuteScalar(MKoneksi.MySqlKoneksi, String.Format("Select Count(*) From masterbrg_pricelist 
                                              Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode))) = 0 Then
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
-                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode), hargajual))
+                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode), hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture)))
                 Else
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Update masterbrg_pricelist SET hargajual={0} where 
-                                            kodebrg='{1}' and tahun='{2}'", hargajual, MySqlHelper.EscapeString(kodebrg),
+                                            kodebrg='{1}' and tahun='{2}'", hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture), MySqlHelper.EscapeString(kodebrg),
                                                 MySqlHelper.EscapeString(periode)))
                 End If
             End While
