@@ -190,7 +190,7 @@ ORDER BY customer.idcustomer;"
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' Step 1: Collect DataGridView data into a List of strings
+        ' Collect DataGridView data into a List of strings
         Dim dataToSerialize As New List(Of String)
         For Each row As DataGridViewRow In DataGridView1.Rows
             If Not row.IsNewRow Then
