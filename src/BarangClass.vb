@@ -12,7 +12,7 @@ Public Class BarangClass
     Private satuanC As String
     Private isiKemasanC As Double
     Private diskonC As String
-    Private hargabelIC As Decimal
+    Private hargaBeliC As Decimal
     Private BrgDataTableC As New DataTable
     Private BrgDataRowC() As DataRow
     Private diskon_customerC As String
@@ -59,10 +59,10 @@ Public Class BarangClass
     End Property
     Public Property HargaBeli() As Decimal
         Get
-            Return hargabelIC
+            Return hargaBeliC
         End Get
         Set(Value As Decimal)
-            hargabelIC = Value
+            hargaBeliC = Value
         End Set
     End Property
 
@@ -164,8 +164,7 @@ Public Class BarangClass
         ' Reads the first row of BrgDataTable, not diskonC, and throws when the table is empty. A
         ' value like "10 5" gives {"10","5"}, and double spaces give empty entries.
         Dim st As String = CStr(BrgDataTableC(0).Item("Diskon"))
-        Dim st1() As String = Split(st, " ")
-        Return st1
+        Return Split(st, " ")
     End Function
     Public Sub Insert()
         Dim MySqlInsert As String = "Insert Into masterbrg SET kodebrg=@kodebrg,namabrg=@namabrg,satuan=@satuan,

@@ -100,8 +100,7 @@ Public Class CariOrder
             Dim vSql As String = "select a.no_ordersup from order_sup a where a.no_order=@noorder"
             ' ExecuteScalar returns only the first row's no_ordersup, or Nothing when the order
             ' has no supplier order.
-            Dim xCmd As String = MySqlHelper.ExecuteScalar(DBX.MySqlKoneksi, vSql, New MySqlParameter("@noorder", xOrderCus))
-            Return xCmd
+            Return MySqlHelper.ExecuteScalar(DBX.MySqlKoneksi, vSql, New MySqlParameter("@noorder", xOrderCus))
         End Using
     End Function
 

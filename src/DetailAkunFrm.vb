@@ -102,7 +102,6 @@ Public Class DetailAkunFrm
         Dim Str As String
         Dim Dcmd As MySqlCommand
         Dim Dt As DataTable
-        Dim Ds As DataView
         Dim Dsql As MySqlDataAdapter
         ' Expects kategori to be filled before loading and at least one account in that category;
         ' its side and report are copied.
@@ -111,7 +110,6 @@ Public Class DetailAkunFrm
         Dcmd.Parameters.AddWithValue("kategori", Me.kategori.Text)
         Dsql = New MySqlDataAdapter(Dcmd)
         Dt = New DataTable
-        Ds = New DataView(Dt)
         Dsql.Fill(Dt)
         Me.DebitKreditTxt.Text = Dt(0)("jenisakun")
         Me.LaporanTxt.Text = Dt(0)("laporan")

@@ -7,8 +7,8 @@ Public Class ImporDbForm
     End Sub
 
     Private Sub ImporDbForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim objmsqli As New imporOrder
-        DataGridView1.DataSource = objmsqli.getOrder
+        Dim objimpor As New imporOrder
+        DataGridView1.DataSource = objimpor.getOrder
     End Sub
 
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter

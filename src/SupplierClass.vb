@@ -182,7 +182,7 @@ Public Class SupplierClass
         cmd.ExecuteNonQuery()
     End Sub
 
-    Public Sub Update(idCustomerCari As String)
+    Public Sub Update(idSupplierCari As String)
         ' Matches the row by the idSupplier property, so call Cari first to load it. The three
         ' ledger account numbers are not changed here.
         Dim query = "Update supplier SET idsupplier=@idsupplier,supplier=@supplier,contact=@contact,
@@ -204,7 +204,7 @@ Public Class SupplierClass
         cmd.ExecuteNonQuery()
         cmd.Dispose()
     End Sub
-    Public Sub Hapus(idCustomerHapus As String, persediaan As String, pendapatan As String, hpp As String)
+    Public Sub Hapus(idSupplierHapus As String, persediaan As String, pendapatan As String, hpp As String)
         ' Both statements run as one command and take the same id, removing the supplier row and
         ' every goods row that points to it.
         Dim Query = "Delete From Supplier Where idsupplier=@idsupplier;
@@ -215,9 +215,8 @@ Public Class SupplierClass
         Dim Query2 = "DELETE from ak_akun where no_akun IN(@persediaan,@pendapatan,@hpp) "
 
 
-        Dim connection = MySqlKoneksi
-        Dim affectedRows = connection.Execute(Query, New With {.idsupplier = idCustomerHapus})
-        Dim affectedRows2 = connection.Execute(Query2, New With {.persediaan = persediaan, .pendapatan = pendapatan, .hpp = hpp})
+        MySqlKoneksi.Execute(Query, New With {.idsupplier = idSupplierHapus})
+        MySqlKoneksi.Execute(Query2, New With {.persediaan = persediaan, .pendapatan = pendapatan, .hpp = hpp})
     End Sub
 
 

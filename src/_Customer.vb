@@ -22,9 +22,7 @@ Public Class _Customer
     Public Function getCustomer(idcustomer As String) As customer
         Dim Strsql As String = "select * from customer where idcustomer=@id"
         Using connc As New MySqlConnection(cr.ConString)
-            Dim hsl As New customer
-            hsl = connc.QueryFirst(Of customer)(Strsql, New With {.id = idcustomer})
-            Return hsl
+            Return connc.QueryFirst(Of customer)(Strsql, New With {.id = idcustomer})
         End Using
     End Function
 
