@@ -3,10 +3,10 @@ Imports Serilog
 
 Public Class BackupRestoreFrm
     ''' <summary>
-    ''' Built once when the form is created, so later changes to Server, Database, User or Password
-    ''' do not reach this form. The port is fixed at 3307.
+    ''' Built once when the form is created, so later changes to Server, Database, User, Password or Port
+    ''' do not reach this form.
     ''' </summary>
-    Private varConString As String = String.Format("Server={0};Database={1};uid={2};pwd={3};Port=3307;charset=utf8;convertzerodatetime=true;SslMode=none", Server, Database, User, Password)
+    Private varConString As String = String.Format("Server={0};Database={1};uid={2};pwd={3};Port={4};charset=utf8;convertzerodatetime=true;SslMode=none", Server, Database, User, Password, Port)
     Private Sub BackupRestoreFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the first row of backup is read. The box is disabled, so the folder changes only
         ' through the SetFolder button.
@@ -27,17 +27,24 @@ Public Class BackupRestoreFrm
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
-        'untuk restore database
-        Using ConRestore As New MySqlConnection(varConString)
-            ConRestore.Open()
-            Dim ComRestore As New MySqlCommand
-            ComRestore.Connection = ConRestore
-            ' MySqlBackup works through this command, so the command needs the open connection
-            ' before the import.
-            Dim MysqlRestore As New MySqlBackup(ComRestore)
-            MysqlRestore.ImportFromFile(fullpath)
-        End Using
-        Me.Cursor = Cursors.Default
+        Try
+            'untuk restore database
+            Using ConRestore As New MySqlConnection(varConString)
+                ConRestore.Open()
+                Dim ComRestore As New MySqlCommand
+                ComRestore.Connection = ConRestore
+                ' MySqlBackup works through this command, so the command needs the open connection
+                ' before the import.
+                Dim MysqlRestore As New MySqlBackup(ComRestore)
+                MysqlRestore.ImportFromFile(fullpath)
+            End Using
+        Catch ex As Exception
+            Log.Error(ex, "Restore database gagal")
+            MessageBox.Show(ex.Message, "Restore Gagal", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
         MessageBox.Show("Database Telah Berhasil Di Restore", "Restore Berhasil", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' Close, not Dispose: under Mono a dialog disposed while shown leaves MDI disabled.
         Close()
@@ -45,7 +52,9 @@ Public Class BackupRestoreFrm
 
     Private Sub ButtonAdv1_Click(sender As Object, e As EventArgs) Handles ButtonAdv1.Click
         'pilih lokasi backup untuk backup otomatis event tutup
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         FolderBrowserDialog1.ShowNewFolderButton = True
         TextBoxExt1.Text = FolderBrowserDialog1.SelectedPath
         ' This update has no where clause, so every row of backup gets the new folder.

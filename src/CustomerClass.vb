@@ -101,26 +101,26 @@ Public Class CustomerClass
     End Property
 
     Private Function idOtomatis()
-        Dim otomatis As String = "CS"
+        Dim kodeawal As String = "CS"
         Dim q As MySqlCommand
 
         ' The codes are zero-padded to a fixed width after "CS", so the text MAX also returns the
         ' highest number. An empty table gives NULL, which leads to the first code, CS000001.
         Dim sqlIdOto As String = "select max(idcustomer) as Maks from customer"
         q = New MySqlCommand(sqlIdOto, MySqlKoneksi)
-        Dim otomasis As String
+        Dim kode As String
         If IsDBNull(q.ExecuteScalar) Then
-            otomasis = "CS" & "000001"
+            kode = "CS" & "000001"
         Else
-            otomasis = q.ExecuteScalar
+            kode = q.ExecuteScalar
             ' This takes the last six characters and adds one, then pads back to six digits. For
             ' example, CS000041 becomes 41 + 1 = 42, which becomes "0000042", is cut to "000042"
             ' and ends as CS000042. Only six digits are kept, so codes are distinct up to
             ' CS999999.
-            otomasis = otomatis & Microsoft.VisualBasic.Right("00000" & (CDbl(Microsoft.VisualBasic.Right(otomasis, 6)) + 1), 6)
+            kode = kodeawal & Microsoft.VisualBasic.Right("00000" & (CDbl(Microsoft.VisualBasic.Right(kode, 6)) + 1), 6)
         End If
         q.Dispose()
-        Return otomasis
+        Return kode
     End Function
 
     Public Sub Insert()
@@ -143,6 +143,7 @@ Public Class CustomerClass
         End With
 
         q.ExecuteNonQuery()
+        q.Dispose()
     End Sub
 
     ''' <summary>
@@ -228,14 +229,14 @@ FROM customer where customer.IdCustomer=@idcustomer"
         Da.Fill(dtCari)
 
         idcustomerC = dtCari(0)("idcustomer")
-        namaTokoC = dtCari(0)("namatoko")
-        contactC = dtCari(0)("contact")
-        telpC = dtCari(0)("telp")
-        rekBankC = dtCari(0)("rekbank")
-        bankC = dtCari(0)("bank")
-        anBankC = dtCari(0)("anbank")
-        jatuhTempoC = dtCari(0)("jatuhtempo")
-        alamatC = dtCari(0)("alamat")
+        namaTokoC = If(IsDBNull(dtCari(0)("namatoko")), Nothing, dtCari(0)("namatoko"))
+        contactC = If(IsDBNull(dtCari(0)("contact")), Nothing, dtCari(0)("contact"))
+        telpC = If(IsDBNull(dtCari(0)("telp")), Nothing, dtCari(0)("telp"))
+        rekBankC = If(IsDBNull(dtCari(0)("rekbank")), Nothing, dtCari(0)("rekbank"))
+        bankC = If(IsDBNull(dtCari(0)("bank")), Nothing, dtCari(0)("bank"))
+        anBankC = If(IsDBNull(dtCari(0)("anbank")), Nothing, dtCari(0)("anbank"))
+        jatuhTempoC = If(IsDBNull(dtCari(0)("jatuhtempo")), 0, dtCari(0)("jatuhtempo"))
+        alamatC = If(IsDBNull(dtCari(0)("alamat")), Nothing, dtCari(0)("alamat"))
         sqlAdapter.Dispose()
         Da.Dispose()
     End Sub

@@ -7,8 +7,8 @@ Public Class ImporDbForm
     End Sub
 
     Private Sub ImporDbForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim objmsqli As New imporOrder
-        DataGridView1.DataSource = objmsqli.getOrder
+        Dim objimpor As New imporOrder
+        DataGridView1.DataSource = objimpor.getOrder
     End Sub
 
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
@@ -22,6 +22,7 @@ Public Class ImporDbForm
 
     Private Sub SfButton1_Click(sender As Object, e As EventArgs) Handles SfButton1.Click
         Dim row As Integer
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         row = DataGridView1.CurrentCell.RowIndex
         Dim data As New order_customer_impor
         data.no_order = DataGridView1.Item(0, row).Value

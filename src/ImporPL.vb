@@ -20,8 +20,7 @@ Public Class ImporPL
         Dim MKoneksi As New Mysql_class
 
 
-        ' Any failing statement is skipped and the loop carries on with the next row.
-        On Error Resume Next
+        ' A failing statement ends the import and the error goes back to the caller.
         Using excelEngine As New ExcelEngine
             Dim app As IApplication = excelEngine.Excel
 
@@ -30,34 +29,29 @@ Public Class ImporPL
             Dim workbook As IWorkbook = app.Workbooks.OpenReadOnly(TextBoxExt1.Text)
 
             Dim WSheet As IWorksheet = workbook.Worksheets(0)
-            Dim namabarang As String = ""
+            Dim kodebrg As String = ""
             Dim periode As String
             Dim hargajual As Decimal
             Dim baris As Integer = 1
-            Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
             ' The year comes from G1, and each row's price is read from column F.
             periode = WSheet("G1").Value
 
             While 1 = 1
                 baris += 1
+                kodebrg = WSheet(String.Format("B{0}", baris)).Text
+                ' An empty column B ends the loop before anything is written.
+                If kodebrg = "" Then
+                    Exit While
+                End If
                 hargajual = WSheet(String.Format("F{0}", baris)).Value
-                namabarang = WSheet(String.Format("B{0}", baris)).Text
                 If MySqlHelper.ExecuteScalar(MKoneksi.MySqlKoneksi, String.Format("Select Count(*) From masterbrg_pricelist 
-                                             Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(namabarang), MySqlHelper.EscapeString(periode))) = 0 Then
+                                             Where kodebrg='{0}' and  tahun='{1}'", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode))) = 0 Then
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
-                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(namabarang), MySqlHelper.EscapeString(periode), hargajual))
+                                            tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(periode), hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture)))
                 Else
                     MySqlHelper.ExecuteNonQuery(MKoneksi.MySqlKoneksi, String.Format("Update masterbrg_pricelist SET hargajual={0} where 
-                                            kodebrg='{1}' and tahun='{2}'", hargajual, MySqlHelper.EscapeString(namabarang),
+                                            kodebrg='{1}' and tahun='{2}'", hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture), MySqlHelper.EscapeString(kodebrg),
                                                 MySqlHelper.EscapeString(periode)))
-                End If
-
-                ' This check comes after the write, so the first row with an empty column B is
-                ' still sent to the database before the loop ends.
-                If namabarang = "" Then
-                    Exit While
                 End If
             End While
         End Using
@@ -84,8 +78,6 @@ Public Class ImporPL
             Dim idSupp As String
             Dim baris As Integer = 1
             Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
             idSupp = idSupplier.Text
             'Proses ini dengan menambahkan Id Supplier dengan yang sudah dipiilih oleh user
             While 1 = 1
@@ -154,8 +146,7 @@ Public Class ImporPL
         OpenFileDialog1.Title = "Pilih File Excel"
         ' This replaces the designer filter, so only .xls files are offered.
         OpenFileDialog1.Filter = "Xls|*.xls"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName = "" Then
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK OrElse OpenFileDialog1.FileName = "" Then
         Else
             filPilih = OpenFileDialog1.FileName
             ' Every import opens TextBoxExt1.Text, so it keeps the full path.
@@ -168,10 +159,8 @@ Public Class ImporPL
                     ' DataBarang".
                     If Me.Text = "Impor PriceList" Then
                         Go()
-                        ' ImporData is an Async Sub, so Task.Run receives it as a plain action,
-                        ' and this await ends at ImporData's first Await, not when every row has
-                        ' been written.
-                        Await Task.Run(AddressOf ImporData)
+                        ' ImporData returns a Task, so this await ends when every row has been written.
+                        Await ImporData()
                         ' This holds the UI thread for 10 seconds before the marquee is stopped.
                         Threading.Thread.Sleep(10000)
                         NoGO()
@@ -185,15 +174,14 @@ Public Class ImporPL
                 End If
             Catch ex As Exception
                 Cursor = Cursors.Default
-                Dim errexcel As Exception = ex
-                MessageBox.Show("Impor Error " & errexcel.Message, "Data Selesai", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Impor Error " & ex.Message, "Data Selesai", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
         End If
 
 
     End Sub
 
-    Private Async Sub ImporData()
+    Private Async Function ImporData() As Task
         Dim MKoneksi As New Mysql_class
 
         Using excelEngine As New ExcelEngine
@@ -212,10 +200,6 @@ Public Class ImporPL
             Dim harga_beli As Decimal
             Dim CabIDrecord As String
             Dim baris As Integer = 1
-            Dim baru As Integer = 0
-
-            Dim nobaru As Integer = 0
-
             'Proses Masukan Data Barang ke tabel barang
             kodebrg = WSheet(String.Format("B{0}", baris)).Value
             While kodebrg <> ""
@@ -257,7 +241,6 @@ Public Class ImporPL
             Dim mycolom As Integer = 71
             Dim myperiode As String
             Dim hargajual As Decimal
-            baris = 1
             Dim barispl As Integer = 1
             ' Row 1 of each price column holds the year, and the walk across columns ends at the
             ' first empty year header.
@@ -282,21 +265,22 @@ Public Class ImporPL
 
                     Dim cekUpdate As Integer = Await MySqlHelper.ExecuteNonQueryAsync(MKoneksi.MySqlKoneksi,
                             String.Format("Update masterbrg_pricelist SET hargajual={0}  where 
-                                            tahun='{1}' and kodebrg='{2}'", hargajual, MySqlHelper.EscapeString(myperiode),
+                                            tahun='{1}' and kodebrg='{2}'", hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture), MySqlHelper.EscapeString(myperiode),
                                                 MySqlHelper.EscapeString(kodebrg)))
                     If cekUpdate = 0 Then
                         Await MySqlHelper.ExecuteNonQueryAsync(MKoneksi.MySqlKoneksi,
                                             String.Format("Insert Into masterbrg_pricelist SET kodebrg='{0}',
                                             tahun='{1}',hargajual={2}", MySqlHelper.EscapeString(kodebrg), MySqlHelper.EscapeString(myperiode),
-                                                        hargajual))
+                                                        hargajual.ToString(System.Globalization.CultureInfo.InvariantCulture)))
                     End If
                 End While
                 mycolom += 1
+                myperiode = WSheet(String.Format("{0}1", Chr(mycolom))).Value
 
             End While
         End Using
 
         MKoneksi.Dispose()
-    End Sub
+    End Function
 
 End Class

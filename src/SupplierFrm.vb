@@ -8,10 +8,8 @@ Public Class SupplierFrm
 
     Private DSup As SupplierClass
     Private dBarang As BarangClass
-    Dim tbSupplier As DataTable = New DataTable
 
     Private Sub SupplierFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        tbSupplier.Dispose()
         Me.Dispose()
     End Sub
 
@@ -93,6 +91,9 @@ Public Class SupplierFrm
             If idSupplier.Text = "(Otomatis)" Then
                 Call InsertAkun()
                 .Insert()
+                Call Kosong()
+                Call SetAkun()
+                idSupplier.Text = "(Otomatis)"
             Else
                 .Update(idSupplier.Text)
                 Call UpdateAkun()
@@ -247,7 +248,7 @@ Public Class SupplierFrm
                             {Chr(13)} No Akun Dihapus MANUAL melalui Menu Akun di Bag. Akuntansi",
                            "Hapus Supplier", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
 
-            If idSupplier.Text = "" Then
+            If idSupplier.Text = "" OrElse idSupplier.Text = "(Otomatis)" Then
                 MessageBox.Show("Pilih Supplier Terlebih Dahulu",
                                 "Pilih Supplier", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

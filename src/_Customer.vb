@@ -20,12 +20,9 @@ Public Class _Customer
     ''' the SQL text. Dapper maps the columns onto the customer properties by name.
     ''' </summary>
     Public Function getCustomer(idcustomer As String) As customer
-        On Error Resume Next
         Dim Strsql As String = "select * from customer where idcustomer=@id"
         Using connc As New MySqlConnection(cr.ConString)
-            Dim hsl As New customer
-            hsl = connc.QueryFirst(Of customer)(Strsql, New With {.id = idcustomer})
-            Return hsl
+            Return connc.QueryFirst(Of customer)(Strsql, New With {.id = idcustomer})
         End Using
     End Function
 
