@@ -61,7 +61,8 @@ Public Class CustomerFrm
             ' or update runs.
             .JatuhTemp = CInt(jatuhTempo.Text)
             ' "(Otomatis)" marks a new customer and leads to Insert. Any other text is treated as
-            ' an existing id and leads to Update. Load and TambahBtn set this marker.
+            ' an existing id and leads to Update. Load, TambahBtn and a finished insert set this
+            ' marker.
             If kodeCustomer.Text = "(Otomatis)" Then
                 .Insert()
                 Kosong()

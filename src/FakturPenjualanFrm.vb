@@ -2,7 +2,6 @@ Imports MySql.Data.MySqlClient
 Public Class FakturPenjualanFrm
 	Dim DCon As New Mysql_class
 	Public ModeForm As Boolean = True
-	Private SimpanSilent As Boolean = False
 	Private Sub OrderForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
 	End Sub
@@ -116,7 +115,6 @@ Public Class FakturPenjualanFrm
 	''' </summary>
 	Private Sub SimpanFaktur(Optional silent As Boolean = False)
 		Dim NoOrderSup As String
-		SimpanSilent = silent
 		Try
 			' A supplier order must already exist for the customer order. Its number drives every
 			' detail row's supplier-order update.
@@ -265,7 +263,7 @@ Public Class FakturPenjualanFrm
 				PDR.Dispose()
 
 				'Posting Jurnal
-				Posting(IdSupLbl.Text)
+				Posting(IdSupLbl.Text, silent)
 
 			End With
 		End Using
@@ -293,7 +291,7 @@ Public Class FakturPenjualanFrm
 	''' 900, 1-30-001 Dr 1,000 and revenue Cr 1,000. Each journal balances, and inventory nets to
 	''' zero.
 	''' </summary>
-	Private Sub Posting(Fidsupplier As String)
+	Private Sub Posting(Fidsupplier As String, silent As Boolean)
 
 		Dim qstring As String = "select no_akun_pendapatan,no_akun_persediaan,no_akun_hpp from supplier where 
                                     idsupplier=@idsupplier"
@@ -342,7 +340,7 @@ Public Class FakturPenjualanFrm
 		' Only this second number is checked. Returning here leaves the purchase lines already
 		' written and skips the sales lines and both history records.
 		If NoJur = 0 Then
-			If SimpanSilent Then Throw New Exception("Gagal Membuat Jurnal")
+			If silent Then Throw New Exception("Gagal Membuat Jurnal")
 			MessageBox.Show("Gagal Membuat Jurnal", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			Return
 		End If
