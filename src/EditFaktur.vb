@@ -192,13 +192,14 @@ Public Class EditFaktur
                 QInsert.Parameters.Add("@dno_order", MySqlDbType.VarString)
 
                 ' Loop melalui setiap item dalam grid
+                Dim NoOrderBaris As String = NoOrderEdit.Text
                 For i As Integer = 0 To DGOrder.Rows.Count - 1
-                    ' A row whose dno_order is set and is not "0" replaces NoOrderEdit.Text. That
+                    ' A row whose dno_order is set and is not "0" replaces NoOrderBaris. That
                     ' number is then used for this row and every later row's order updates,
-                    ' remainder check and status change, until another row replaces it. noOrderSup
-                    ' keeps the value read before the loop.
+                    ' remainder check and status change, until another row replaces it. The form's
+                    ' NoOrderEdit and noOrderSup keep the values read before the loop.
                     If DGOrder.Item("dno_order", i).Value IsNot Nothing AndAlso DGOrder.Item("dno_order", i).Value.ToString() <> "0" Then
-                        NoOrderEdit.Text = DGOrder.Item("dno_order", i).Value.ToString()
+                        NoOrderBaris = DGOrder.Item("dno_order", i).Value.ToString()
                     End If
 
                     ' Column 0 is CKodeBrg.
@@ -211,7 +212,7 @@ Public Class EditFaktur
                     Dim QSisa = Convert.ToDecimal(DGOrder.Item("CQtySisa", i).Value)
                     ' Isi parameter dengan nilai baru untuk setiap item
                     QInsert.Parameters("@no_faktur").Value = NoFaktur.Text
-                    QInsert.Parameters("@no_order").Value = NoOrderEdit.Text
+                    QInsert.Parameters("@no_order").Value = NoOrderBaris
                     QInsert.Parameters("@no_ordersup").Value = noOrderSup
                     QInsert.Parameters("@kodebrg").Value = KodeBrg
                     QInsert.Parameters("@namabrg").Value = DGOrder.Item("CNamaBrg", i).Value.ToString
@@ -231,11 +232,11 @@ Public Class EditFaktur
                     QInsert.ExecuteNonQuery()
 
                     ' Writes the edited customer discount back to the customer order line, keyed
-                    ' by the current NoOrderEdit.Text.
+                    ' by the current NoOrderBaris.
                     Using QUpdateDiskon As New MySqlCommand("UPDATE order_customer_dtl SET diskon_customer = @diskon_customer,harga_stdiskon = @harga_stdiskon WHERE no_order = @no_order AND kodebrg = @kodebrg", DCon.MySqlKoneksi, transaction)
                         QUpdateDiskon.Parameters.AddWithValue("@diskon_customer", DGOrder.Item("CDiskonCus", i).Value)
                         QUpdateDiskon.Parameters.AddWithValue("@harga_stdiskon", DGOrder.Item("CHargaDiskon", i).Value)
-                        QUpdateDiskon.Parameters.AddWithValue("@no_order", NoOrderEdit.Text)
+                        QUpdateDiskon.Parameters.AddWithValue("@no_order", NoOrderBaris)
                         QUpdateDiskon.Parameters.AddWithValue("@kodebrg", KodeBrg)
                         QUpdateDiskon.ExecuteNonQuery()
                     End Using
@@ -244,20 +245,20 @@ Public Class EditFaktur
                     'sudah terima barang akan masuk ke log barang
                     'update qty di master barang
                     Using QSumSisa As New MySqlCommand("SELECT COALESCE(SUM(a.qtysisa), 0) FROM order_customer_dtl a WHERE a.no_order = @no_order", DCon.MySqlKoneksi, transaction)
-                        QSumSisa.Parameters.AddWithValue("@no_order", NoOrderEdit.Text)
+                        QSumSisa.Parameters.AddWithValue("@no_order", NoOrderBaris)
                         Dim TotalSisa As Integer
                         TotalSisa = Convert.ToInt32(QSumSisa.ExecuteScalar())
 
                         If TotalSisa = 0 Then
                             Using QUpdateOrderCustSup As New MySqlCommand("UPDATE order_customer SET status_order = 'SUDAH TERIMA' WHERE no_order = @no_order;UPDATE order_sup SET status_order = 'SUDAH TERIMA' WHERE no_order = @no_order", DCon.MySqlKoneksi, transaction)
-                                QUpdateOrderCustSup.Parameters.AddWithValue("@no_order", NoOrderEdit.Text)
+                                QUpdateOrderCustSup.Parameters.AddWithValue("@no_order", NoOrderBaris)
                                 QUpdateOrderCustSup.ExecuteNonQuery()
                             End Using
                             ' The order total is copied only once the order's remainder reaches
                             ' zero.
                             Using QUpdateTotalCust As New MySqlCommand("UPDATE order_customer SET total_order = @total_order WHERE no_order = @no_order", DCon.MySqlKoneksi, transaction)
                                 QUpdateTotalCust.Parameters.AddWithValue("@total_order", TotalCustomer.DecimalValue)
-                                QUpdateTotalCust.Parameters.AddWithValue("@no_order", NoOrderEdit.Text)
+                                QUpdateTotalCust.Parameters.AddWithValue("@no_order", NoOrderBaris)
                                 QUpdateTotalCust.ExecuteNonQuery()
                             End Using
 
@@ -345,12 +346,11 @@ Public Class EditFaktur
             Throw New Exception("Total harga tidak boleh 0 atau negatif")
         End If
 
-        ' A journal number of 0 shows a message and leaves before any journal line or history row
-        ' is touched.
+        ' A journal number of 0 throws before any journal line or history row is touched, so the
+        ' caller rolls the save back.
         Dim NomorJurnal As Integer = NoJurnal()
         If NomorJurnal = 0 Then
-            MessageBox.Show("Gagal Membuat Jurnal", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
+            Throw New Exception("Gagal Membuat Jurnal")
         End If
         ' ===== PROSES JURNAL =====
         Dim GQuery As String =
@@ -604,6 +604,8 @@ Public Class EditFaktur
                             DGOrder.Item("CQtySisa", e.RowIndex).Value = DGOrder.Item("CQtyOrder", e.RowIndex).Value - InputQty
                             DGOrder.Item("CQtyTerima", e.RowIndex).Value = 0
                         End If
+                        ' The next edit of this row is measured from this input.
+                        DGOrder.Item("CQtyTerima", e.RowIndex).Value = InputQty
                     End If
                 End If
 

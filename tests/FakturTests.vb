@@ -120,6 +120,8 @@ Public Class FakturTests
                     End If
                 End Sub}
                 ef.LoadBrgBtn.PerformClick()
+                ' Two edits in a row: the remainder follows the last input (4 received, 1 left: 3 then 5 leaves 0).
+                ef.DGOrder("CInputQty", 0).Value = "3"
                 ef.DGOrder("CInputQty", 0).Value = "5"
                 Assert.Equal(60000D, ef.TotalCustomer.DecimalValue)
                 ef.SimpanBtn.PerformClick()
@@ -143,15 +145,16 @@ Public Class FakturTests
         End Try
     End Sub
 
-    ''' <summary>An invoice without discounts lowered in Edit Faktur: the receivable 1-30-001 follows the new amount and the journal stays balanced.</summary>
+    ''' <summary>An invoice without discounts, its line from a second order, lowered in Edit Faktur: the receivable 1-30-001 follows the new amount, the journal stays balanced, and a second save keeps the invoice's own order.</summary>
     <Fact>
     Public Sub EditFakturTanpaDiskonJurnalSeimbang()
         SiapkanOrder()
         TestDb.Exec("insert into faktur_jual (no_faktur,no_suratjalan,no_order,tgl_order,idcustomer,namatoko,contact,alamat,telp,total_order,tgl_jatuhtempo,term,idsupplier,supplier,total_beli)
                      values (@p1,'SJ-T7-2',@p0,curdate(),'CS000701','Toko Uji','Budi','Jl. Uji 1','0812',6000,curdate()+interval 14 day,14,'SP000701','Supplier Uji',6000)", NoOrder, NoFakturUji)
         TestDb.Exec("insert into faktur_jual_dtl (no_faktur,kodebrg,namabrg,qtyorder,qtyterima,harga,diskon_customer,harga_stdiskon,diskonrp,subtotal,satuan,isiperdos,subtotalsup,dno_order)
-                     values (@p1,'BRG-B','Barang B',2,2,500,'',500,'',6000,'Dos',6,6000,@p0)", NoOrder, NoFakturUji)
+                     values (@p1,'BRG-B','Barang B',2,2,500,'',500,'',6000,'Dos',6,6000,'CS209901-00702')", NoOrder, NoFakturUji)
         TestDb.Exec("update order_customer_dtl set qtykirim=2,qtysisa=0 where kodebrg='BRG-B'")
+        TestDb.Exec("insert into order_sup (no_ordersup,no_order,idsupplier,status_order) values ('SS209901-00702','CS209901-00702','SP000701','ORDER SUPPLIER')")
         ' The six lines Faktur posts: purchase on the delivery note, sale on the invoice.
         Dim jurnal = "insert into ak_bukujurnal (no,tanggal,noreferensi,no_akun,debit,kredit) values (1,curdate(),@p0,@p1,@p2,@p3)"
         TestDb.Exec(jurnal, "SJ-T7-2", "1-40-001", 6000, 0)
@@ -169,7 +172,10 @@ Public Class FakturTests
                 Assert.Equal(3000D, ef.TotalCustomer.DecimalValue)
                 ef.SimpanBtn.PerformClick()
                 Assert.Contains("Faktur Tersimpan", d.Seen)
+                ef.SimpanBtn.PerformClick()
             End Using
+            Assert.Equal(NoOrder, ef.NoOrderEdit.Text)
+            Assert.Equal(NoOrder, TestDb.Scalar("select no_order from faktur_jual where no_faktur=@p0", NoFakturUji))
             Assert.Equal(3000D, CDec(TestDb.Scalar("select debit from ak_bukujurnal where noreferensi=@p0 and no_akun='1-30-001'", NoFakturUji)))
             Assert.Equal("9000.00/9000.00", TestDb.Scalar("select concat(sum(debit),'/',sum(kredit)) from ak_bukujurnal"))
         Finally
