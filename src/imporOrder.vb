@@ -559,10 +559,10 @@ Public Class imporOrder
         ' debit 1-30-001 and credit pendapatan for the customer total. Debits equal credits within
         ' the number.
         myNo = globalMod.NoJurnal()
-        ' When NoJurnal returns 0, only the purchase pair exists. The sale entries and both
-        ' history rows are skipped, and the import carries on in the same transaction.
+        ' When NoJurnal returns 0, the exception rolls the whole file back, the purchase pair
+        ' included.
         If myNo = 0 Then
-            MessageBox.Show("Gagal Membuat Jurnal", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw New Exception("Gagal Membuat Jurnal")
         Else
             bukujurnal = New With {.no = myNo, .tanggal = tbOrderCus.tgl_order, .noreferensi = surat_jalan,
                                    .keterangan = "Pembelian dari " & tbOrderSup.supplier,
