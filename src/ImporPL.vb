@@ -97,8 +97,8 @@ Public Class ImporPL
                     .IdSupplier = idSupp
                     .HargaBeli = harga_beli
                     Try
-                        ' An empty code in column B ends the import. Rows whose database call
-                        ' throws are skipped, and baru counts only the rows that did not throw.
+                        ' An empty code in column B ends the import. A row whose database call
+                        ' throws ends the import, and the error goes back to the caller.
                         If kodebrg = "" Then
                             Exit While
                         Else
@@ -111,7 +111,7 @@ Public Class ImporPL
                         End If
                         baru += 1
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 End With
 
